@@ -1,0 +1,2 @@
+Partial Class POSTCC
+End Class

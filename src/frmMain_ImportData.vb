@@ -1,0 +1,208 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports ZenroTro.StdFunc
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Replaces AcStkAll with the exported stock items and keeps existing picture paths. It exits
+    ''' with a log line if either file is missing.
+    ''' </summary>
+    Private Sub ImportStockData()
+        Dim RowAffect As Integer
+        Dim CommandLine() As String
+        Try
+            Dim RecCnt As Integer
+            Dim StkTable As New DataTable
+            RecCnt = 0
+
+            If IsFileExist(txtImportDir.Text & "\AcStkAll.xml") And IsFileExist(txtImportDir.Text & "\AcStkAllCol.xml") Then
+            Else
+                lstLog.Items.Add("Stock Item File Not Found...")
+                Exit Sub
+            End If
+            Dim InFile As New IO.StreamReader(txtImportDir.Text & "\AcStkAll.xml")
+            Dim InStru As New IO.StreamReader(txtImportDir.Text & "\AcStkAllCol.xml")
+            Dim StrLine As String
+            Dim RowCount As Integer
+            Dim IndCnt As Integer
+            Dim RowFields As DataRow
+            StrLine = ""
+
+            ' The first line of the column file lists the column names, separated by "|". If that
+            ' file is empty, ReadLine returns Nothing and ToString throws, and the catch below
+            ' logs it.
+            StrLine = InStru.ReadLine().ToString
+            'dataset defintion
+            StkTable.TableName = "AcStkAll"
+            CommandLine = StrLine.Split("|")
+            For IndCnt = 0 To CommandLine.GetUpperBound(0)
+                ' Columns added by name only are String columns, so every value read here is text
+                ' and is converted by CDec and CDate at insert time.
+                StkTable.Columns.Add(CommandLine(IndCnt))
+            Next
+            ' ReadXml loads only elements that match the TableName set above.
+            StkTable.ReadXml(InFile)
+            InFile.Close()
+            InStru.Close()
+
+            lstLog.Items.Add("Importing Stock Item..." & Now.ToLongTimeString)
+            Me.Refresh()
+
+            ' Picture paths are not part of the export, so they are saved by barcode before
+            ' AcStkAll is truncated and put back once the new rows are in. This must run before
+            ' the truncate below.
+            ExecuteSQLStmt("Truncate Table AcStkPicPath ")
+            ExecuteSQLStmt("Insert into AcStkPicPath Select Barcode,PicturePath from AcStkall Where Not picturepath Is null and not Picturepath =" & stQuotedStr(""))
+
+            ExecuteSQLStmt("Truncate Table AcStkAll")
+
+            RowCount = StkTable.Rows.Count
+            lstLog.Items.Add("Total Item to be update :" & RowCount.ToString)
+            lstLog.Items.Add("Updating Stock Item Record..." & Now.ToLongTimeString)
+            Me.Refresh()
+            If RowCount > 0 Then
+
+                AcStkAllTableAdapter.Connection = conn
+                For Each RowFields In StkTable.Rows
+
+                    RecCnt = RecCnt + 1
+
+                    ' The argument order must match the adapter's Insert parameters. A blank or
+                    ' unparsable number or date makes CDec or CDate throw. The loop then stops,
+                    ' and the rows inserted so far stay in AcStkAll.
+                    AcStkAllTableAdapter.Insert(RowFields("StockID").ToString, RowFields("Uom").ToString, RowFields("IsBaseUom").ToString, RowFields("Uom").ToString, "M", 1, 0, RowFields("BarCode").ToString, CDec(RowFields("POSPrice")), RowFields("Description").ToString, _
+                                      RowFields("Description1").ToString, RowFields("Category").ToString, CDec(RowFields("Cost")), CDec(RowFields("Price1")), CDec(RowFields("Price2")), CDec(RowFields("Price3")), CDec(RowFields("Price4")), CDec(RowFields("Price5")), 0, 0, 0, CDec(RowFields("BalanceQty")), _
+                                      RowFields("Notes").ToString, RowFields("Grp").ToString, RowFields("Brand").ToString, "", "", RowFields("Colour").ToString, RowFields("Sizes").ToString, _
+                                      CDec(RowFields("MinimumPrice")), 0, 0, CDec(RowFields("POSPoints")), CDec(RowFields("POSRedeemPoints")), RowFields("ISBN").ToString, RowFields("Pwp").ToString, CDate(RowFields("PwpDate")), _
+                                      0, 0, CDec(RowFields("POSPwpAmount")), CDec(RowFields("POSPwpPrice")), RowFields("MixID").ToString, CDec(RowFields("DiscQty")), CDec(RowFields("Discount")), _
+                                      0, 0, "", RowFields("POSIsFreeOne").ToString, CDec(RowFields("PromoPrice")), CDate(RowFields("PromoStaTime")), CDate(RowFields("PromoEndTime")), "N", "N", CDate(RowFields("StkStaDate")), _
+                                      CDate(RowFields("PwpEndDate")), CDate(RowFields("FreeStaDate")), CDate(RowFields("FreeEndDate")), RowFields("ChPriceExc").ToString, RowFields("Counter").ToString, CDate(RowFields("EditDate")), CDate(RowFields("MixStaDate")), _
+                                      CDate(RowFields("MixEndDate")), 0, CDec(RowFields("MixDiscount")), "", CDec(RowFields("Tax")), RowFields("ArticleNo").ToString, "N", RowFields("Active").ToString, _
+                                      RowFields("AcGstTaxCodeSupply").ToString, RowFields("IsOpenNotes").ToString, RowFields("sIsGSTCom").ToString, RowFields("sIsGSTItem").ToString)
+                    ' The label is refreshed only at records 1, 1001, 2001 and so on, to limit
+                    ' repaints on large files.
+                    If RecCnt Mod 1000 = 1 Then
+                        lblProcess.Text = "Process Record " & RecCnt.ToString & " of " & RowCount.ToString
+                        Me.Refresh()
+                    End If
+                Next
+                ' Items whose barcode is not in AcStkPicPath get a NULL picture path. If
+                ' AcStkPicPath holds one barcode twice, the subquery returns more than one value
+                ' and this update fails. It only runs when the export had rows.
+                ExecuteSQLStmt("Update AcStkAll Set picturepath = (Select PicturePath from AcStkPicPath Where AcStkPicPath.Barcode = AcStkall.barcode)")
+
+                lstLog.Items.Add("Import Stock Item Completed..." & Now.ToLongTimeString)
+                Me.Refresh()
+            End If
+        Catch ex As Exception
+            lstLog.Items.Add("Error Update Stock Item " & ex.Message.ToString)
+
+        End Try
+    End Sub
+
+
+    Private Sub btnImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnImport.Click
+        If CheckOneEz() = True Then
+            Exit Sub
+        End If
+
+        ' This folder is created if absent, but the files are read from the folder in
+        ' txtImportDir.
+        Dim dir As New DirectoryInfo("C:\EldeNix\TouchNPOS\Data\Import")
+        If dir.Exists = False Then
+            dir.Create()
+        End If
+
+        ' ImportStockData and ImportGroupData catch their own errors. A failure in either is only
+        ' logged, and the sequence goes on to the success message.
+        Try
+            TabControl1.SelectTab(0)
+            ImportStockData()
+            ImportGroupData()
+            ImportCategoryData()
+            ImportCardData()
+            ImportMiscData()
+            ImportStockPromotion()
+            ImportPWPPromotion()
+            ImportBuyNFreeN()
+            ImportCardGroupDiscount()
+            ImportDiscountQty()
+            MsgBox("Successful Import Data...", MsgBoxStyle.OkOnly, "Import")
+            Me.Cursor = Cursors.Default
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            lstLog.Items.Add(ex.Message.ToString)
+            MsgBox("Error During Import Data...", MsgBoxStyle.OkOnly, "Error Importing...")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Replaces AcGroup with the exported item groups, reading columns the same way as the stock
+    ''' import.
+    ''' </summary>
+    Private Sub ImportGroupData()
+        Dim RowAffect As Integer
+        Dim CommandLine() As String
+        Try
+            Dim RecCnt As Integer
+            Dim StkTable As New DataTable
+            RecCnt = 0
+            If IsFileExist(txtImportDir.Text & "\AcGroup.xml") And IsFileExist(txtImportDir.Text & "\AcGroupCol.xml") Then
+            Else
+                lstLog.Items.Add("Group File Not Found...")
+                Exit Sub
+            End If
+
+            Dim InFile As New IO.StreamReader(txtImportDir.Text & "\AcGroup.xml")
+            Dim InStru As New IO.StreamReader(txtImportDir.Text & "\AcGroupCol.xml")
+            Dim StrLine As String
+            Dim RowCount As Integer
+            Dim IndCnt As Integer
+            Dim RowFields As DataRow
+            StrLine = ""
+
+            StrLine = InStru.ReadLine().ToString
+            'dataset defintion
+            StkTable.TableName = "AcGroup"
+            CommandLine = StrLine.Split("|")
+            For IndCnt = 0 To CommandLine.GetUpperBound(0)
+                StkTable.Columns.Add(CommandLine(IndCnt))
+            Next
+            StkTable.ReadXml(InFile)
+            InFile.Close()
+            InStru.Close()
+
+            lstLog.Items.Add("Importing Group Record..." & Now.ToLongTimeString)
+            Me.Refresh()
+            ExecuteSQLStmt("Truncate Table AcGroup")
+
+            RowCount = StkTable.Rows.Count
+            lstLog.Items.Add("Total Item to be update :" & RowCount.ToString)
+            lstLog.Items.Add("Updating Stock Group Record..." & Now.ToLongTimeString)
+            Me.Refresh()
+            If RowCount > 0 Then
+
+                AcGroupTableAdapter.Connection = conn
+                For Each RowFields In StkTable.Rows
+
+                    RecCnt = RecCnt + 1
+
+                    AcGroupTableAdapter.Insert(RowFields("Code").ToString, RowFields("Description").ToString, RowFields("CreateBy").ToString, CDate(RowFields("CreateDate")), _
+                                               RowFields("EditBy").ToString, CDate(RowFields("EditDate")), CDec(RowFields("Points")), CDec(RowFields("PointAmount")))
+                    ' Unlike the stock import, the label and form are refreshed for every group
+                    ' row.
+                    lblProcess.Text = "Process Record " & RecCnt.ToString & " of " & RowCount.ToString
+                    Me.Refresh()
+
+                Next
+                lstLog.Items.Add("Update Stock Group Completed..." & Now.ToLongTimeString)
+            End If
+        Catch ex As Exception
+            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
+
+        End Try
+    End Sub
+
+End Class
