@@ -225,7 +225,7 @@ Partial Public Class frmMain
         Try
             ' If the stored interval cannot be converted or assigned, the default of 5 minutes is
             ' used.
-            txtInterval.Value = CInt(My.Settings.Interval)
+            txtInterval.Value = My.Settings.Interval
         Catch
             txtInterval.Value = 5
         End Try

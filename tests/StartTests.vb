@@ -77,6 +77,7 @@ Public Class StartTests
                    Assert.False(form.chkMember.Checked)
                    Assert.True(form.chkDownloadAll.Checked)
                    Assert.True(form.chkICenter.Checked)
+                   Assert.Equal(3.5D, form.txtInterval.Value)
 
                    form.chkICenter.Checked = False
                    form.chkDownloadAll.Checked = False
