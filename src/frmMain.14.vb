@@ -35,7 +35,8 @@ Partial Public Class frmMain
 
         ' All matching headers are loaded before the loop starts. The IsSync updates made inside
         ' the loop do not change the set being walked. Fill opens and closes the connection
-        ' itself.
+        ' itself. The header columns the query reads are added first to an older database.
+        CreateAcCSMcolumn()
         adapt.Fill(dt)
         ' The adapter is disposed once the headers are in memory. The variable is then reused for
         ' each sale's detail query.
@@ -59,6 +60,9 @@ Partial Public Class frmMain
                     UploadDepositCompleteSale(row)
                 End If
 
+                'Add Extra Column To AcCSD
+                CreateAcCSDColumn()
+
                 ' SelectAcCSD has the same rule as the header query: it must end where a WHERE
                 ' clause can be appended. This query returns only the lines of the current
                 ' document.
@@ -71,9 +75,6 @@ Partial Public Class frmMain
                 ' If a sale has no detail rows, the loop below does nothing. The header is still
                 ' uploaded and the sale is still marked synced.
                 adapt.Fill(dtDetl)
-
-                'Add Extra Column To AcCSD
-                CreateAcCSDColumn()
 
                 ' The Barcode column must exist in the detail query. It is read for every row, on
                 ' both branches.
@@ -282,9 +283,6 @@ Partial Public Class frmMain
                 Next
 
 
-                ' Called once per sale, before the header insert, the same way the detail column
-                ' step runs before the detail inserts.
-                CreateAcCSMcolumn()
                 ' The name array and the value array are matched by position. Adding, removing or
                 ' reordering a field means changing both arrays at the same index, or every later
                 ' value goes to the wrong parameter. IsSync is always sent as "N", whatever the
@@ -292,10 +290,10 @@ Partial Public Class frmMain
                 RemoteCommand1.Execute("Insert_AcCSMPosUpload", _
                                        New String() {"DocumentNo", "CardID", "DocumentDate", "SalesPerson" _
                                           , "Area", "ShipVia", "ShipAttention", "ShipAddress1" _
-                                          , "ShipAddress2", "     ShipAddress3", "ShipAddress4" _
+                                          , "ShipAddress2", "ShipAddress3", "ShipAddress4" _
                                           , "ShipTel1", "ShipTel2", "Amount", "Discount", "Tax" _
                                           , "Remark", "CreateBy", "CreateDate", "EditBy" _
-                                          , "     EditDate", "Counter", "IsSync" _
+                                          , "EditDate", "Counter", "IsSync" _
                                           , "Terminal", "Cash", "Cashier", "TotalQty" _
                                           , "Change", "DocumentTime", "Card", "Other", "CardNo" _
                                           , "BankCharges", "ApprovalCode", "CardType" _

@@ -219,7 +219,7 @@ Partial Public Class frmMain
             Me.Refresh()
 
             If iRowTotal > 0 Then
-
+                ExecuteSQLStmt("Truncate Table AcPosMenu")
                 For Each rsPOSCatMenu In POSTCC.Tables.Item("TCAcPosMenu").Rows
                     RowCount = RowCount + 1
                     sCmd = " Insert Into AcPosMenu(Code, Description)" & _

@@ -33,7 +33,7 @@ Partial Public Class frmMain
             ' The work runs on the UI thread, so the form is repainted by hand to show each log
             ' line as it is added.
             Me.Refresh()
-            POSMisc.AcSm.Clear()
+            POSMisc.AcCardGroup.Clear()
             ' Download-all fetches every server row and empties the local table. Otherwise only
             ' rows at or after the cutoff are fetched and merged in by code.
             If chkDownloadAll.Checked = True Then
@@ -113,7 +113,7 @@ Partial Public Class frmMain
                             RemObjects.DataAbstract.Expressions.BinaryOperator.GreaterOrEqual)
             lstLog.Items.Add("Download Income Code Record from Server..." & Now.ToLongTimeString)
             Me.Refresh()
-            POSMisc.AcSm.Clear()
+            POSMisc.AcIncome.Clear()
             If chkDownloadAll.Checked = True Then
                 remoteDataAdapter.Fill(POSMisc, New String() {"AcIncome"})
                 ' Same order as the card group table: fetch first, then truncate.
@@ -171,7 +171,7 @@ Partial Public Class frmMain
                             RemObjects.DataAbstract.Expressions.BinaryOperator.GreaterOrEqual)
             lstLog.Items.Add("Download Occupation Code Record from Server..." & Now.ToLongTimeString)
             Me.Refresh()
-            POSMisc.AcSm.Clear()
+            POSMisc.AcOccupation.Clear()
             If chkDownloadAll.Checked = True Then
                 remoteDataAdapter.Fill(POSMisc, New String() {"AcOccupation"})
                 ' Same order as the card group table: fetch first, then truncate.
@@ -229,7 +229,7 @@ Partial Public Class frmMain
                             RemObjects.DataAbstract.Expressions.BinaryOperator.GreaterOrEqual)
             lstLog.Items.Add("Download Race Code Record from Server..." & Now.ToLongTimeString)
             Me.Refresh()
-            POSMisc.AcSm.Clear()
+            POSMisc.AcRace.Clear()
             If chkDownloadAll.Checked = True Then
                 remoteDataAdapter.Fill(POSMisc, New String() {"AcRace"})
                 ' Same order as the card group table: fetch first, then truncate.
@@ -282,12 +282,12 @@ Partial Public Class frmMain
             xrowCount = 0 : xSQL = "" : xSQLP = ""
             WhereC = New RemObjects.DataAbstract.Expressions.BinaryExpression( _
                             New RemObjects.DataAbstract.Expressions.FieldExpression("EditDate"), _
-                            New RemObjects.DataAbstract.Expressions.ConstantExpression(dRaceDate, _
+                            New RemObjects.DataAbstract.Expressions.ConstantExpression(dAreaDate, _
                             RemObjects.DataAbstract.Schema.DataType.DateTime), _
                             RemObjects.DataAbstract.Expressions.BinaryOperator.GreaterOrEqual)
             lstLog.Items.Add("Download Area Code Record from Server..." & Now.ToLongTimeString)
             Me.Refresh()
-            POSMisc.AcSm.Clear()
+            POSMisc.AcArea.Clear()
             If chkDownloadAll.Checked = True Then
                 remoteDataAdapter.Fill(POSMisc, New String() {"AcArea"})
                 ' Same order as the card group table: fetch first, then truncate.

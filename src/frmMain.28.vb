@@ -117,15 +117,18 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Uploads the unsynced sales UploadCashSales leaves behind, those whose Status is not 'C', as
     ''' held sales: every line through Insert_AccstempDUpload, then the header through
-    ''' Insert_AcCsTempMUpload, and only then marks the local header synced. A failure is logged
-    ''' and that sale stays unsynced.
+    ''' Insert_AcCsTempMUpload, and only then marks the local header synced. A sale a deposit
+    ''' matches is left out, as UploadDeposit sends it. A failure is logged, the held-sale rows
+    ''' already sent for that sale are deleted on the server, and the sale stays unsynced.
     ''' </summary>
     Private Sub UploadIncompleteCashSales()
         Dim adapt As SqlDataAdapter
         Dim dt, dtDetl As DataTable
         Dim row, rowDetl As DataRow
 
-        adapt = New SqlDataAdapter(SelectAcCSM & " Where IsNull(Status,'') <> @Status And isSync = @IsSync Order By DocumentDate", sConnStr)
+        adapt = New SqlDataAdapter(SelectAcCSM & " Where IsNull(Status,'') <> @Status And isSync = @IsSync" & _
+                                   " And Not Exists (Select MatchDocument From AcDeposit Where MatchDocument = AcCSM.DocumentNo Or MatchDocument = AcCSM.ReceiptNo)" & _
+                                   " Order By DocumentDate", sConnStr)
         adapt.SelectCommand.Parameters.AddWithValue("@Status", "C")
         adapt.SelectCommand.Parameters.AddWithValue("@IsSync", "N")
 
@@ -187,6 +190,8 @@ Partial Public Class frmMain
                 End Using
             Catch ex As Exception
                 lstLog.Items.Add("Upload Error on Incomplete CashSales No = " & row("DocumentNo").ToString & " : " & ex.ToString)
+                ExecServerSQLCommand("Delete AcCSTempMUpload WHERE documentno = " & stQuotedStr(row("DocumentNo").ToString))
+                ExecServerSQLCommand("Delete AcCSTempDUpload WHERE documentno = " & stQuotedStr(row("DocumentNo").ToString))
             End Try
         Next
     End Sub

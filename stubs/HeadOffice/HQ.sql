@@ -2,7 +2,7 @@
 -- A logical table named in remoteDataAdapter.Fill is the table of the same name here (columns of the program's
 -- typed DataTable, then the filter fields and the fields the code reads that the typed table lacks); command
 -- Insert_X inserts its parameters into table X, Delete_X deletes from X; SQL texts run here as sent.
--- T-SQL, one statement per batch, batches separated by GO. No keys, indexes, views or procedures
+-- T-SQL, one statement per batch, batches separated by GO. No keys, indexes, views (PosCSMissingB aside) or procedures
 -- (dbo.pfReCalConfirmSales, called with EXEC, exists only on the real server).
 
 -- Columns: typed POSMisc.AcArea.
@@ -440,6 +440,23 @@ CREATE TABLE TCAcDrataZoPromoBuyNFreeN (
 )
 GO
 
+-- Columns: typed POSTCC.TCAcDrataZoPromoCardGroup, then Counter, DocumentType, Confirmation, Active.
+CREATE TABLE TCAcDrataZoPromoCardGroup (
+    CardGroup nvarchar(10),
+    DiscountType nvarchar(10),
+    DiscountTypeDesc nvarchar(10),
+    Discount decimal(18,4),
+    DateStart datetime,
+    DateEnd datetime,
+    TimeStart datetime,
+    TimeEnd datetime,
+    Counter varchar(10),
+    DocumentType varchar(10),
+    Confirmation nvarchar(1),
+    Active nvarchar(1)
+)
+GO
+
 -- Columns: typed POSTCC.TCAcDrataZoPromoDiscountQty, then Counter, DocumentType, QtyDiscType, Confirmation.
 CREATE TABLE TCAcDrataZoPromoDiscountQty (
     StockID nvarchar(20),
@@ -488,6 +505,23 @@ CREATE TABLE TCAcDrataZoPromoMixNMatch (
     MixID nvarchar(20),
     MIxQty decimal(18,4),
     Discount decimal(18,4),
+    Counter varchar(10),
+    DocumentType varchar(10),
+    Confirmation nvarchar(1),
+    Active nvarchar(1)
+)
+GO
+
+-- Columns: typed POSTCC.TCAcDrataZoPromoPWP, then Counter, DocumentType, Confirmation, Active.
+CREATE TABLE TCAcDrataZoPromoPWP (
+    StockID nvarchar(20),
+    UOM nvarchar(5),
+    DateStart datetime,
+    DateEnd datetime,
+    TimeStart datetime,
+    TimeEnd datetime,
+    PWPPrice decimal(18,4),
+    PWPAmount decimal(18,4),
     Counter varchar(10),
     DocumentType varchar(10),
     Confirmation nvarchar(1),
@@ -1076,8 +1110,6 @@ CREATE TABLE AcCSDPosUpload (
 GO
 
 -- Target of command Insert_AcCSMPosUpload (85 parameters, in order); also DELETEd by SQL text.
--- The program passes two parameter names with five leading spaces ("     ShipAddress3", "     EditDate",
--- frmMain.14.vb); both spellings exist here so the insert works whether the stand-in trims names or not.
 CREATE TABLE AcCSMPosUpload (
     DocumentNo varchar(20),
     CardID varchar(20),
@@ -1088,7 +1120,7 @@ CREATE TABLE AcCSMPosUpload (
     ShipAttention nvarchar(50),
     ShipAddress1 nvarchar(50),
     ShipAddress2 nvarchar(50),
-    [     ShipAddress3] nvarchar(50),
+    ShipAddress3 nvarchar(50),
     ShipAddress4 nvarchar(50),
     ShipTel1 varchar(20),
     ShipTel2 varchar(20),
@@ -1099,7 +1131,7 @@ CREATE TABLE AcCSMPosUpload (
     CreateBy varchar(10),
     CreateDate datetime,
     EditBy varchar(10),
-    [     EditDate] datetime,
+    EditDate datetime,
     Counter varchar(10),
     IsSync nvarchar(1),
     Terminal varchar(10),
@@ -1163,10 +1195,12 @@ CREATE TABLE AcCSMPosUpload (
     Tax1AcGSTTaxCode varchar(10),
     Tax1WOGST money,
     IsInv nvarchar(1),
-    IsGSTFullTaxInv nvarchar(1),
-    ShipAddress3 nvarchar(50),
-    EditDate datetime
+    IsGSTFullTaxInv nvarchar(1)
 )
+GO
+
+-- Logical table PosCSMissingB (Repost Cash Sales, frmMain.30.vb): the cash sales uploaded to this server.
+CREATE VIEW PosCSMissingB AS SELECT DocumentNo, Counter, DocumentDate FROM AcCSMPosUpload
 GO
 
 -- Target of command Insert_AccstempDUpload (32 parameters); also updated/deleted by SQL text as AccsTempDUpload.

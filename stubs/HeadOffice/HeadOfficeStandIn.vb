@@ -191,7 +191,7 @@ Module Program
             Using cmd As New SqlCommand("", conn)
                 Dim names As New List(Of String), conds As New List(Of String)
                 For Each p In params
-                    Dim key As String = If(p.Key, "").Trim()
+                    Dim key As String = If(p.Key, "")
                     If Not cols.ContainsKey(key) OrElse names.Contains(colNames(key), StringComparer.OrdinalIgnoreCase) Then Continue For
                     Dim v As Object = If(p.Value, DBNull.Value)
                     Try
