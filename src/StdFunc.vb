@@ -93,12 +93,15 @@ Module StdFunc
   End Sub
 
   Public Function IsFileExist(ByVal sPath As String) As Boolean
-    Dim fi As New System.IO.FileInfo(sPath)
-    If fi.Exists Then
+    ' The file is opened as the import then reads it: under Mono with MONO_IOMAP=all a "\" path is
+    ' mapped when a file is opened, but not by FileInfo.Exists.
+    Try
+      Using New System.IO.FileStream(sPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+      End Using
       IsFileExist = True
-    Else
+    Catch
       IsFileExist = False
-    End If
+    End Try
   End Function
 
   Public Function GetIP(ByVal sHost As String) As String

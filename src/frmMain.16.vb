@@ -77,8 +77,9 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Updating Salesperson Record..." & Now.ToLongTimeString)
                 Me.Refresh()
                 If cnt > 0 Then
-                    ' The adapter runs its queries on the shared form connection.
-                    AcSmTableAdapter.Connection = Conn
+                    ' The adapter gets a connection of its own: the shared form connection is
+                    ' still Nothing when no earlier import section has run a statement.
+                    AcSmTableAdapter.Connection = New SqlConnection(sConnStr)
 
                     For Each drRead In dtRead.Rows
                         i = i + 1
@@ -490,7 +491,7 @@ Partial Public Class frmMain
                 Me.Refresh()
                 ' With an empty file, neither the inserts nor the printer cleanup run.
                 If cnt > 0 Then
-                    AcCatTableAdapter.Connection = Conn
+                    AcCatTableAdapter.Connection = New SqlConnection(sConnStr)
 
                     dtCat = New DataTable
                     For Each drRead In dtRead.Rows

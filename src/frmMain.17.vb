@@ -32,7 +32,7 @@ Partial Public Class frmMain
         Try
 
             If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcCard.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcCardCol.xml")) Then
-                lstLog.Items.Add("Category File Not Found...")
+                lstLog.Items.Add("Card File Not Found...")
                 Exit Sub
             End If
 
@@ -551,6 +551,9 @@ Partial Public Class frmMain
                     oSqlCmd.Parameters("@EndTime").Value = CDate(drCardGroup("TimeEnd"))
 
                     If conn.State = ConnectionState.Closed Then conn.Open()
+                    oSqlCmd.ExecuteNonQuery()
+                    oSqlCmd = New SqlClient.SqlCommand("Update AcCard Set IsCardGroupDisc='Y' Where CardGroup=@CardGroup", conn)
+                    oSqlCmd.Parameters.AddWithValue("@CardGroup", drCardGroup("CardGroup").ToString)
                     oSqlCmd.ExecuteNonQuery()
 
                     lblProcess.Text = "Process Record " & iCount.ToString & " of " & iTotRecord.ToString

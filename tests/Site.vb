@@ -111,7 +111,7 @@ Public NotInheritable Class Site
     End Sub
 
     Private Sub Load(ByVal database As String, ByVal script As String)
-        Dim p As Process = Launch(SqlServerExe(), "load """ & DataFolder & """ " & database & " """ & script & """")
+        Dim p As Process = Launch(SqlServerExe(), "load """ & DataFolder & """ " & database & " """ & script & """", False)
         p.WaitForExit()
         If p.ExitCode <> 0 Then Throw New InvalidOperationException("Loading " & script & " failed: " & p.StandardOutput.ReadToEnd())
     End Sub
@@ -120,11 +120,18 @@ Public NotInheritable Class Site
         Return Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServerStandIn.exe")
     End Function
 
-    Private Shared Function Launch(ByVal exe As String, ByVal arguments As String) As Process
+    ''' <summary>Starts a stand-in; a server's output is drained and dropped, a load's is kept for its error.</summary>
+    Private Shared Function Launch(ByVal exe As String, ByVal arguments As String, Optional ByVal server As Boolean = True) As Process
         Dim info As New ProcessStartInfo("mono", """" & exe & """ " & arguments)
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
-        Return Process.Start(info)
+        info.RedirectStandardError = server
+        Dim p As Process = Process.Start(info)
+        If server Then
+            p.BeginOutputReadLine()
+            p.BeginErrorReadLine()
+        End If
+        Return p
     End Function
 
     Private Shared Function FreePort() As Integer
