@@ -74,7 +74,7 @@ Partial Public Class frmMain
             If intCtr > 0 Then
                 ' Resetting every item first means only items in today's download end up with 'Y'.
                 ' PwpDate, PwpEndDate, PosPwpPrice and PosPwpAmount are not reset.
-                ExecuteSQLStmt("Update AcStkAll Set PWP = 'N'")
+                ExecuteSQLParams("Update AcStkAll Set PWP = @p0", "N")
                 For Each tr In POSTCC.Tables("TCAcDrataZoPromoPWP").Rows
 
                     i = i + 1

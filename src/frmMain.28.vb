@@ -190,8 +190,12 @@ Partial Public Class frmMain
                 End Using
             Catch ex As Exception
                 lstLog.Items.Add("Upload Error on Incomplete CashSales No = " & row("DocumentNo").ToString & " : " & ex.ToString)
-                ExecServerSQLCommand("Delete AcCSTempMUpload WHERE documentno = " & stQuotedStr(row("DocumentNo").ToString))
-                ExecServerSQLCommand("Delete AcCSTempDUpload WHERE documentno = " & stQuotedStr(row("DocumentNo").ToString))
+                Try
+                    RemoteCommand1.Execute("Delete_AcCsTempMUpload", New String() {"DocumentNo"}, New Object() {row("DocumentNo").ToString})
+                    RemoteCommand1.Execute("Delete_AccstempDUpload", New String() {"DocumentNo"}, New Object() {row("DocumentNo").ToString})
+                Catch exDelete As Exception
+                    lstLog.Items.Add(exDelete.ToString)
+                End Try
             End Try
         Next
     End Sub
