@@ -126,6 +126,8 @@ Partial Public Class frmMain
         Dim dt, dtDetl As DataTable
         Dim row, rowDetl As DataRow
 
+        ' The lines are read with SelectAcCSD, so an older AcCSD gets its extra columns first.
+        CreateAcCSDColumn()
         adapt = New SqlDataAdapter(SelectAcCSM & " Where IsNull(Status,'') <> @Status And isSync = @IsSync" & _
                                    " And Not Exists (Select MatchDocument From AcDeposit Where MatchDocument = AcCSM.DocumentNo Or MatchDocument = AcCSM.ReceiptNo)" & _
                                    " Order By DocumentDate", sConnStr)

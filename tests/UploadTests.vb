@@ -192,14 +192,17 @@ Public Class UploadTests
     Public Sub AnOlderDatabaseGetsTheMissingSaleColumnsAndItsSalesGoUp()
         Using s As New Site()
             Site.Execute(s.Pos, "Alter Table AcCSM Drop Column IsGSTFullTaxInv")
-            Site.Execute(s.Pos, "Alter Table AcCSD Drop Column IsTradeIn")
-            Site.Execute(s.Pos, "Insert Into AcCSM (DocumentNo, DocumentDate, Counter, Terminal, Amount, Deposit, Status, IsSync) " & _
-                         "Values ('OLD01', @p0, '01', 'T1', 12, 0, 'C', 'N')", Day)
-            Site.Execute(s.Pos, "Insert Into AcCSD (DocumentNo, ItemNo, StockID, Qty, Price, BarCode, UOM, UomQty) Values ('OLD01', 1, 'STK1', 1, 12, 'B100', 'PCS', 1)")
+            ' A held sale on its own first: its lines need the added AcCSD columns as well.
+            For Each sale As String() In {New String() {"OLD00", "H"}, New String() {"OLD01", "C"}}
+                Site.Execute(s.Pos, "Alter Table AcCSD Drop Column IsTradeIn")
+                Site.Execute(s.Pos, "Insert Into AcCSM (DocumentNo, DocumentDate, Counter, Terminal, Amount, Deposit, Status, IsSync) " & _
+                             "Values (@p1, @p0, '01', 'T1', 12, 0, @p2, 'N')", Day, sale(0), sale(1))
+                Site.Execute(s.Pos, "Insert Into AcCSD (DocumentNo, ItemNo, StockID, Qty, Price, BarCode, UOM, UomQty) Values (@p0, 1, 'STK1', 1, 12, 'B100', 'PCS', 1)", sale(0))
 
-            Upload(s, False)
+                Upload(s, False)
 
-            Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcCSM Where DocumentNo = 'OLD01'"))
+                Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcCSM Where DocumentNo = @p0", sale(0)))
+            Next
             Assert.Equal("N", Value(s.Hq, "Select IsGSTFullTaxInv From AcCSMPosUpload Where DocumentNo = 'OLD01'"))
             Assert.Equal("N", Value(s.Hq, "Select IsTradeIn From AcCSDPosUpload Where DocumentNo = 'OLD01'"))
             Dim columns As DataTable = Site.Query(s.Pos, "Select Top 0 * From AcCSM")
