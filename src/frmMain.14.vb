@@ -35,8 +35,10 @@ Partial Public Class frmMain
 
         ' All matching headers are loaded before the loop starts. The IsSync updates made inside
         ' the loop do not change the set being walked. Fill opens and closes the connection
-        ' itself. The header columns the query reads are added first to an older database.
+        ' itself. The header and line columns the queries read are added first to an older database.
         CreateAcCSMcolumn()
+        'Add Extra Column To AcCSD
+        CreateAcCSDColumn()
         adapt.Fill(dt)
         ' The adapter is disposed once the headers are in memory. The variable is then reused for
         ' each sale's detail query.
@@ -59,9 +61,6 @@ Partial Public Class frmMain
                     ' or header row is sent for this sale.
                     UploadDepositCompleteSale(row)
                 End If
-
-                'Add Extra Column To AcCSD
-                CreateAcCSDColumn()
 
                 ' SelectAcCSD has the same rule as the header query: it must end where a WHERE
                 ' clause can be appended. This query returns only the lines of the current

@@ -100,14 +100,7 @@ Partial Public Class frmMain
                                                      drUpdate("Address3").ToString, drUpdate("Address4").ToString, _
                                                      drUpdate("GSTRegNo").ToString})
 
-                Using cn As New SqlConnection(sConnStr)
-                    Using cmd As New SqlCommand("Update AcCSMFullTaxInv Set IsSync = @IsSync Where DocumentNo = @DocumentNo", cn)
-                        cmd.Parameters.AddWithValue("@IsSync", "Y")
-                        cmd.Parameters.AddWithValue("@DocumentNo", drUpdate("DocumentNo").ToString)
-                        cn.Open()
-                        cmd.ExecuteNonQuery()
-                    End Using
-                End Using
+                ExecuteSQLParams("Update AcCSMFullTaxInv Set IsSync = @p0 Where DocumentNo = @p1", "Y", drUpdate("DocumentNo").ToString)
             Catch ex As Exception
                 lstLog.Items.Add("Upload Error on Full Tax Invoice No = " & drUpdate("DocumentNo").ToString & " : " & ex.ToString)
             End Try
@@ -126,8 +119,6 @@ Partial Public Class frmMain
         Dim dt, dtDetl As DataTable
         Dim row, rowDetl As DataRow
 
-        ' The lines are read with SelectAcCSD, so an older AcCSD gets its extra columns first.
-        CreateAcCSDColumn()
         adapt = New SqlDataAdapter(SelectAcCSM & " Where IsNull(Status,'') <> @Status And isSync = @IsSync" & _
                                    " And Not Exists (Select MatchDocument From AcDeposit Where MatchDocument = AcCSM.DocumentNo Or MatchDocument = AcCSM.ReceiptNo)" & _
                                    " Order By DocumentDate", sConnStr)
@@ -182,14 +173,7 @@ Partial Public Class frmMain
                                           , row("JobNo").ToString, row("IsGSTReg").ToString, row("RefHoldSales").ToString _
                                           , row("fGSTAmtDep"), row("Tax1AcGSTTaxCode").ToString})
 
-                Using cn As New SqlConnection(sConnStr)
-                    Using cmd As New SqlCommand("Update AcCSM Set IsSync = @IsSync Where DocumentNo = @DocumentNo", cn)
-                        cmd.Parameters.AddWithValue("@IsSync", "Y")
-                        cmd.Parameters.AddWithValue("@DocumentNo", row("DocumentNo").ToString)
-                        cn.Open()
-                        cmd.ExecuteNonQuery()
-                    End Using
-                End Using
+                ExecuteSQLParams("Update AcCSM Set IsSync = @p0 Where DocumentNo = @p1", "Y", row("DocumentNo").ToString)
             Catch ex As Exception
                 lstLog.Items.Add("Upload Error on Incomplete CashSales No = " & row("DocumentNo").ToString & " : " & ex.ToString)
                 Try

@@ -45,11 +45,7 @@ Partial Public Class frmMain
 
             For Each dr As ZenroTro.PosCSMissing.PosCSMissingARow In PosCSMissing1.PosCSMissingA.Rows
                 If PosCSMissing1.PosCSMissingB.FindByDocumentNo(dr.DocumentNo) Is Nothing Then
-                    Using cn As New SqlConnection(sConnStr), cmd As New SqlCommand("Update AcCSM Set IsSync='N' , ReSync='Y' Where DocumentNo = @DocumentNo", cn)
-                        cmd.Parameters.AddWithValue("@DocumentNo", dr.DocumentNo)
-                        cn.Open()
-                        cmd.ExecuteNonQuery()
-                    End Using
+                    ExecuteSQLParams("Update AcCSM Set IsSync = @p0, ReSync = @p1 Where DocumentNo = @p2", "N", "Y", dr.DocumentNo)
                     lstLog.Items.Add("Repost Cash Sales No = " & dr.DocumentNo)
                     iCount += 1
                 End If
