@@ -28,9 +28,6 @@ Partial Public Class frmMain
             dt = New DataTable
             adapter.Fill(dt)
             adapter.Dispose()
-            ' The shared connection the sync steps open and close, made here so that a step run
-            ' before any ExecuteSQLStmt call finds it.
-            conn = New SqlConnection(sConnStr)
 
             If dt.Rows.Count > 0 Then
                 ' Max() over an empty table returns NULL, which arrives as DBNull and stringifies
@@ -241,6 +238,9 @@ Partial Public Class frmMain
         chkMember.Checked = My.Settings.DownloadMember
 
         sConnStr = GetFileContents("ConnStr.Dat")
+        ' The shared connection the jobs' steps open and close, made here so that a step run
+        ' before any ExecuteSQLStmt call finds it.
+        conn = New SqlConnection(sConnStr)
 
         chkDownloadAll.Checked = My.Settings.DownloadAll
         chkICenter.Checked = My.Settings.DLFromLANTALIA

@@ -77,9 +77,8 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Updating Salesperson Record..." & Now.ToLongTimeString)
                 Me.Refresh()
                 If cnt > 0 Then
-                    ' The adapter gets a connection of its own: the shared form connection is
-                    ' still Nothing when no earlier import section has run a statement.
-                    AcSmTableAdapter.Connection = New SqlConnection(sConnStr)
+                    ' The adapter runs its queries on the shared form connection.
+                    AcSmTableAdapter.Connection = Conn
 
                     For Each drRead In dtRead.Rows
                         i = i + 1
@@ -491,7 +490,7 @@ Partial Public Class frmMain
                 Me.Refresh()
                 ' With an empty file, neither the inserts nor the printer cleanup run.
                 If cnt > 0 Then
-                    AcCatTableAdapter.Connection = New SqlConnection(sConnStr)
+                    AcCatTableAdapter.Connection = Conn
 
                     dtCat = New DataTable
                     For Each drRead In dtRead.Rows
