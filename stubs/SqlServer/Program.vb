@@ -51,7 +51,6 @@ Module Program
         Directory.CreateDirectory(dataDir)
         Dim conn As New SqliteConnection("Data Source=" & Path.Combine(dataDir, database.ToLowerInvariant() & ".db") & ";Version=3")
         conn.Open()
-        TSqlTranslator.RegisterFunctions(conn)
         Using cmd As New SqliteCommand("PRAGMA busy_timeout=30000", conn)
             cmd.ExecuteNonQuery()
         End Using

@@ -50,24 +50,6 @@ Public Module TSqlTranslator
         Return String.Join(";" & vbLf, outs.ToArray())
     End Function
 
-    ''' <summary>Adds the functions the translated SQL calls to a newly opened connection.</summary>
-    ''' <remarks>Translate writes GETDATE() as SQLite's strftime, so nothing it emits needs a custom function; GETDATE is
-    ''' registered (process-wide, bound by Mono.Data.Sqlite to connections opened afterwards) for SQL that bypasses Translate.</remarks>
-    Public Sub RegisterFunctions(ByVal conn As SqliteConnection)
-        SyncLock CharTypes
-            If Not registered Then SqliteFunction.RegisterFunction(GetType(GetDateFunction)) : registered = True
-        End SyncLock
-    End Sub
-    Private registered As Boolean
-
-    <SqliteFunction(Name:="GETDATE", Arguments:=0, FuncType:=FunctionType.Scalar)>
-    Friend Class GetDateFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(ByVal args() As Object) As Object
-            Return DateTime.Now.ToString(DateFormat, CultureInfo.InvariantCulture)
-        End Function
-    End Class
-
     ' ---------------------------------------------------------------- tokens
     Private Function Tokenize(ByVal s As String) As List(Of Tok)
         Dim r As New List(Of Tok), i As Integer = 0, sp As Boolean = False
