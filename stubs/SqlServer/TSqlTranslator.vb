@@ -3,7 +3,6 @@ Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Public Module TSqlTranslator
     ''' <summary>Dates are stored as text in this one format, so text order is date order.</summary>
