@@ -207,7 +207,7 @@ Partial Public Class frmMain
                                                 }, New Object() {rowDetl("DocumentNo").ToString _
                                                                 , rowDetl("ItemNo") _
                                                                 , rowDetl("StockID").ToString _
-                                                                , 0 _
+                                                                , rowDetl("Qty") _
                                                                 , rowDetl("Cost") _
                                                                 , rowDetl("Price") _
                                                                 , rowDetl("Discount") _

@@ -18,7 +18,7 @@ Public Class UploadTests
     Private Shared Sub Line(ByVal s As Site, ByVal docNo As String, ByVal itemNo As Integer, ByVal barcode As String, ByVal price As Decimal)
         Site.Execute(s.Pos, "Insert Into AcCSD (DocumentNo, ItemNo, StockID, Qty, Cost, Price, Discount, CreateDate, EditDate, " & _
                      "BarCode, UOM, UomQty, ItemAmount, ItemTotal, fGSTAmt, GSTPrice, GSTComAmt) " & _
-                     "Values (@p0, @p1, @p2, 1, 1, @p3, 0, @p4, @p4, @p2, 'PCS', 1, @p3, @p3, 0, 0, 0)", docNo, itemNo, barcode, price, Day)
+                     "Values (@p0, @p1, @p2, 2, 1, @p3, 0, @p4, @p4, @p2, 'PCS', 1, @p3, @p3, 0, 0, 0)", docNo, itemNo, barcode, price, Day)
     End Sub
 
     Private Shared Function Value(ByVal connection As String, ByVal sql As String, ByVal ParamArray values As Object()) As String
@@ -75,6 +75,7 @@ Public Class UploadTests
 
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcCSM Where DocumentNo = 'CS001'"))
             Assert.Equal(2, Count(s.Hq, "Select * From AcCSDPosUpload Where DocumentNo = 'CS001'"))
+            Assert.Equal("2", Value(s.Hq, "Select Cast(Qty As int) From AcCSDPosUpload Where DocumentNo = 'CS001' And ItemNo = 1"))
             Dim header As DataRow = Site.Query(s.Hq, "Select ShipAddress3, EditDate, Amount From AcCSMPosUpload Where DocumentNo = 'CS001'").Rows(0)
             Assert.Equal("Block C", header("ShipAddress3").ToString)
             Assert.Equal(Day.AddHours(1), CDate(header("EditDate")))
