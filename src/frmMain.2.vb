@@ -63,6 +63,9 @@ Partial Public Class frmMain
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
+            ' Mono's NotifyIcon does not join the container it is given; left to its finalizer, it
+            ' talks to an X display already closed and the ended program crashes or hangs.
+            nfiAutoAgent.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
