@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' Builds the argument string for the external updater and checks this client's version against the
@@ -23,8 +24,7 @@ Public Class SmartUpdaterInfo
 
     Public Const ProductName As String = "TouchNPOSClientSocket"
     ''' <summary>
-    ''' IsVersionCompatible compares against these as text, for example "2014.2 Build 0007". Keep
-    ''' the zero-padded build so the lengths line up.
+    ''' IsVersionCompatible compares against these number by number, for example "2014.2 Build 0007".
     ''' </summary>
     Public Const ProductVersion As String = "2014.2"
     Public Const ProductBuild As String = "0007"
@@ -108,7 +108,7 @@ Public Class SmartUpdaterInfo
     ''' </summary>
     Public Function IsVersionCompatible(ByRef strError As String) As Boolean
         Dim strWebServerVersion = frmMain._SmartRemoteService.ClientSocketCompatibleVersion()
-        If strWebServerVersion > Instance.ProgramVersion & " Build " & Instance.ProgramBuildNo Then
+        If CompareVersionText(strWebServerVersion, Instance.ProgramVersion & " Build " & Instance.ProgramBuildNo) > 0 Then
             IsVersionCompatible = False
             strError = "Version Not Compatible with Server Socket." & vbCrLf & "Please upgrade to version " & strWebServerVersion
             Exit Function
@@ -117,9 +117,9 @@ Public Class SmartUpdaterInfo
         Dim db As DataTable = StdFunc.OpenSql("Select ClientSocketCompatibleVersion From SysParam")
         If db.Rows.Count > 0 Then
             Dim strDatabaseVersion = db.Rows(0)("ClientSocketCompatibleVersion").ToString()
-            ' Compared as text, character by character, against e.g. "2014.2 Build 0007". A
-            ' greater stored string means a newer client is required.
-            If strDatabaseVersion > Instance.ProgramVersion & " Build " & Instance.ProgramBuildNo Then
+            ' Compared number by number against e.g. "2014.2 Build 0007". A
+            ' greater stored version means a newer client is required.
+            If CompareVersionText(strDatabaseVersion, Instance.ProgramVersion & " Build " & Instance.ProgramBuildNo) > 0 Then
                 IsVersionCompatible = False
                 strError = "Version Not Compatible with TouchNPOS database." & vbCrLf & "Please upgrade to version " & strDatabaseVersion
                 Exit Function
@@ -132,5 +132,18 @@ Public Class SmartUpdaterInfo
         End If
         IsVersionCompatible = True
         strError = String.Empty
+    End Function
+
+    Private Shared Function CompareVersionText(ByVal strLeft As String, ByVal strRight As String) As Integer
+        Dim aLeft As MatchCollection = Regex.Matches(If(strLeft, String.Empty), "\d+")
+        Dim aRight As MatchCollection = Regex.Matches(If(strRight, String.Empty), "\d+")
+        For i As Integer = 0 To Math.Min(aLeft.Count, aRight.Count) - 1
+            Dim sLeft As String = aLeft(i).Value.TrimStart("0"c)
+            Dim sRight As String = aRight(i).Value.TrimStart("0"c)
+            Dim nCmp As Integer = sLeft.Length.CompareTo(sRight.Length)
+            If nCmp = 0 Then nCmp = String.CompareOrdinal(sLeft, sRight)
+            If nCmp <> 0 Then Return nCmp
+        Next
+        Return aLeft.Count.CompareTo(aRight.Count)
     End Function
 End Class
