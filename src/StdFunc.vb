@@ -29,7 +29,7 @@ Module StdFunc
   ' ----------------------------------------------------------------------------------
   ' Save strData to file fullpath, if any error then ErrInfo contain error msg
   ' ----------------------------------------------------------------------------------
-  Public Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
+  Public Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As Boolean
     Dim bAns As Boolean = False
     Dim objReader As System.IO.StreamWriter
     Try
@@ -72,24 +72,28 @@ Module StdFunc
     Dim sField As String = "Line 0|Line 1|Line 2|Line 3"
     Dim objReader, oRead As System.IO.StreamReader
     objReader = New System.IO.StreamReader("C:\SmartPOS\AcCSM.xml")
-    oRead = New System.IO.StreamReader("C:\SmartPOS\AcCSMCol.xml")
-    Dim tblData As New DataTable
-    Dim stmp As String = ""
-    ' The first line of the column file, split on "|", gives the column names. An empty file makes
-    ' ReadLine return Nothing and this line throws.
-    stmp = oRead.ReadLine.ToString
-    Dim asField() As String = stmp.Split("|"c)
-    Dim i As Integer
-    For i = 0 To asField.GetUpperBound(0)
-      tblData.Columns.Add(asField(i))
-    Next i
+    oRead = Nothing
+    Try
+      oRead = New System.IO.StreamReader("C:\SmartPOS\AcCSMCol.xml")
+      Dim tblData As New DataTable
+      Dim stmp As String = ""
+      ' The first line of the column file, split on "|", gives the column names. An empty file makes
+      ' ReadLine return Nothing and this line throws.
+      stmp = oRead.ReadLine.ToString
+      Dim asField() As String = stmp.Split("|"c)
+      Dim i As Integer
+      For i = 0 To asField.GetUpperBound(0)
+        tblData.Columns.Add(asField(i))
+      Next i
 
-    ' Columns and table name are set before ReadXml, which matches the XML elements against them.
-    tblData.TableName = "AcCSM"
+      ' Columns and table name are set before ReadXml, which matches the XML elements against them.
+      tblData.TableName = "AcCSM"
 
-    tblData.ReadXml(objReader)
-    objReader.Close()
-    oRead.Close()
+      tblData.ReadXml(objReader)
+    Finally
+      objReader.Close()
+      If oRead IsNot Nothing Then oRead.Close()
+    End Try
   End Sub
 
   Public Function IsFileExist(ByVal sPath As String) As Boolean
