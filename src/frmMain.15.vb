@@ -360,8 +360,8 @@ Partial Public Class frmMain
                                                     myRow2("Uom").ToString, _
                                                     CDbl(myRow2("UomQty")), _
                                                     CDbl(myRow2("Conversion_Rate")), _
-                                                    "", _
-                                                    "", _
+                                                    myRow2("BaseUom").ToString, _
+                                                    myRow2("Operator").ToString, _
                                                     CDbl(myRow2("ItemAmount")), _
                                                     CDbl(myRow2("ItemTotal")), _
                                                     "", _
@@ -603,8 +603,8 @@ Partial Public Class frmMain
 
                 sCol = sCol & "|" & myDt.Columns(i).ToString
             Next
-            Dim sw As StreamWriter
-            Dim swCol As StreamWriter
+            Dim sw As StreamWriter = Nothing
+            Dim swCol As StreamWriter = Nothing
             Try
 
                 sw = New System.IO.StreamWriter(txtExportDir.Text & "\" & sTableName & ".xml")
@@ -612,14 +612,18 @@ Partial Public Class frmMain
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                If sw IsNot Nothing Then sw.Close()
                 Exit Sub
             End Try
-            swCol.Write(sCol)
-            ' The table is written without an inline schema, so column types are not recorded in
-            ' either file.
-            myDt.WriteXml(sw)
-            sw.Close()
-            swCol.Close()
+            Try
+                swCol.Write(sCol)
+                ' The table is written without an inline schema, so column types are not recorded in
+                ' either file.
+                myDt.WriteXml(sw)
+            Finally
+                sw.Close()
+                swCol.Close()
+            End Try
         End If
 
     End Sub
