@@ -20,8 +20,8 @@ Partial Public Class frmMain
 
         Dim xfilename As String
 
-        Dim SR As IO.StreamReader
-        Dim SRCol As IO.StreamReader
+        Dim SR As IO.StreamReader = Nothing
+        Dim SRCol As IO.StreamReader = Nothing
         Dim Col As String
 
         Dim objCommand As SqlCommand
@@ -110,6 +110,7 @@ Partial Public Class frmMain
                 Col = ""
                 Col = SRCol.ReadLine().ToString
                 dtRead.Clear()
+                dtRead.Columns.Clear()
                 dtRead.Dispose()
                 dtRead.TableName = "AcDefAcc"
                 xa = Col.Split("|"c)
@@ -431,6 +432,9 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' There is no transaction, so changes made before the error remain.
             lstLog.Items.Add("Error Update Misc Data " & ex.Message.ToString())
+            If SR IsNot Nothing Then SR.Close()
+            If SRCol IsNot Nothing Then SRCol.Close()
+            If Conn.State = ConnectionState.Open Then Conn.Close()
             Exit Sub
         End Try
 
@@ -446,8 +450,8 @@ Partial Public Class frmMain
         Dim dtRead As DataTable
         Dim i, cnt, idx As Integer
 
-        Dim SR As IO.StreamReader
-        Dim SRCol As IO.StreamReader
+        Dim SR As IO.StreamReader = Nothing
+        Dim SRCol As IO.StreamReader = Nothing
         Dim Col As String
 
 
@@ -527,6 +531,8 @@ Partial Public Class frmMain
             ' Unlike ImportMiscData, this method has no completion line after the Try, so an error
             ' is the last message logged.
             lstLog.Items.Add("Error Update Category Data " & ex.Message.ToString())
+            If SR IsNot Nothing Then SR.Close()
+            If SRCol IsNot Nothing Then SRCol.Close()
         End Try
 
     End Sub
