@@ -24,8 +24,8 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim drCustomer As DataRow
 
@@ -133,6 +133,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -142,15 +145,15 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim dtPromo As DataTable
         Dim drPromo As DataRow
         Try
             dtPromo = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoStockPromo.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoStockPromo.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoStockPromo.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoStockPromoCol.xml")) Then
                 lstLog.Items.Add("Stock Promotion File Not Found...")
                 Exit Sub
             End If
@@ -202,6 +205,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Stock Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -211,15 +217,15 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim dtPurchaseWith As DataTable
         Dim drPWP As DataRow
         Try
             dtPurchaseWith = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoPWP.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoPWP.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoPWP.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoPWPCol.xml")) Then
                 lstLog.Items.Add("Purchase With Purchase Promotion File Not Found...")
                 Exit Sub
             End If
@@ -268,6 +274,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Purchase With Purchase Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -277,15 +286,15 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim dtMixnMatch As DataTable
         Dim drMixnMatch As DataRow
         Try
             dtMixnMatch = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoMixNMatch.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoMixNMatch.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoMixNMatch.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoMixNMatchCol.xml")) Then
                 lstLog.Items.Add("Purchase With Purchase Promotion File Not Found...")
                 Exit Sub
             End If
@@ -335,6 +344,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Mix and Match Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -344,15 +356,15 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim dtBuyNFreeN As DataTable
         Dim drBuyNFreeN As DataRow
         Try
             dtBuyNFreeN = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoBuyNFreeN.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoBuyNFreeN.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoBuyNFreeN.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoBuyNFreeNCol.xml")) Then
                 lstLog.Items.Add("Buy 1 Free 1 Promotion File Not Found...")
                 Exit Sub
             End If
@@ -401,6 +413,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Buy 1 Free 1 Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -410,15 +425,15 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim dtDiscQty As DataTable
         Dim drDiscQty As DataRow
         Try
             dtDiscQty = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoDiscountQty.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoDiscountQty.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoDiscountQty.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoDiscountQtyCol.xml")) Then
                 lstLog.Items.Add("Discount Quantity Promotion File Not Found...")
                 Exit Sub
             End If
@@ -468,6 +483,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Discount Quantity Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
@@ -477,8 +495,8 @@ Partial Public Class frmMain
         Dim iCount As Integer = 0
         Dim iTotRecord As Integer
         Dim iField As Integer
-        Dim srData1 As StreamReader
-        Dim srCol As StreamReader
+        Dim srData1 As StreamReader = Nothing
+        Dim srCol As StreamReader = Nothing
         Dim strFld As String = ""
         Dim strSQL As String = ""
         Dim oSqlCmd As SqlClient.SqlCommand
@@ -486,7 +504,7 @@ Partial Public Class frmMain
         Dim drCardGroup As DataRow
         Try
             dtCardGroup = New DataTable
-            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoCardGroup.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoCardGroup.xml")) Then
+            If Not (StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoCardGroup.xml") And StdFunc.IsFileExist(Me.txtImportDir.Text & "\AcDrataZoPromoCardGroupCol.xml")) Then
                 lstLog.Items.Add("Buy Card Group Promotion File Not Found...")
                 Exit Sub
             End If
@@ -566,6 +584,9 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             lstLog.Items.Add("Error Update Card Group Promotion Data " & ex.Message.ToString)
+        Finally
+            If srData1 IsNot Nothing Then srData1.Close()
+            If srCol IsNot Nothing Then srCol.Close()
         End Try
 
     End Sub
