@@ -67,8 +67,7 @@ Partial Public Class frmMain
                                    New ConstantExpression(tNow, DataType.DateTime), BinaryOperator.GreaterOrEqual),
                                    BinaryOperator.And)
 
-            ' The server-side filter for this download is only the counter and the STKPROMO
-            ' document type.
+            ' This filter holds only the counter and the STKPROMO document type.
             tWhere = New BinaryExpression(
                              New BinaryExpression(
                                New FieldExpression("Counter"),
@@ -84,7 +83,7 @@ Partial Public Class frmMain
             ' The local table is cleared before Fill, so rows from an earlier run are not
             ' processed again.
             POSTCC.TCAcDrataZoStockPromo.Clear()
-            remoteDataAdapter.Fill(POSTCC, New String() {"TCAcDrataZoStockPromo"}, New WhereExpression() {tWhere})
+            remoteDataAdapter.Fill(POSTCC, New String() {"TCAcDrataZoStockPromo"}, New WhereExpression() {tExpression1})
 
             Dim iItemCount As Integer = CInt(POSTCC.Tables("TCAcDrataZoStockPromo").Rows.Count)
 
@@ -177,9 +176,13 @@ Partial Public Class frmMain
                     Refresh()
 
                     ' The shared connection is opened and closed around each single insert.
-                    SqlComm.Connection.Open()
-                    SqlComm.ExecuteNonQuery()
-                    SqlComm.Connection.Close()
+                    Try
+                        SqlComm.Connection.Open()
+                        SqlComm.ExecuteNonQuery()
+                    Finally
+                        SqlComm.Connection.Close()
+                        SqlComm.Dispose()
+                    End Try
                     ' tQuery is built with +=, so it must be emptied after each row. Otherwise the
                     ' next command would repeat the earlier INSERT statements.
                     tQuery = ""

@@ -577,7 +577,7 @@ CREATE TABLE TCAcDrataZoPromoRangeDiscount (
 )
 GO
 
--- Columns: typed POSTCC.TCAcDrataZoStockPromo, then Counter.
+-- Columns: typed POSTCC.TCAcDrataZoStockPromo, then Counter, Confirmation, Active.
 CREATE TABLE TCAcDrataZoStockPromo (
     DateStart datetime,
     DateEnd datetime,
@@ -590,7 +590,9 @@ CREATE TABLE TCAcDrataZoStockPromo (
     BuyFixedQty decimal(18,4),
     QtyDiscValue decimal(18,4),
     IsQtyDiscValue nvarchar(1),
-    Counter varchar(10)
+    Counter varchar(10),
+    Confirmation nvarchar(1),
+    Active nvarchar(1)
 )
 GO
 
