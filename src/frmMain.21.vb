@@ -190,8 +190,11 @@ Partial Public Class frmMain
                     cMw.Parameters("@Barcode").Value = rMegaBar("Barcode").ToString
 
                     cMw.Connection.Open()
-                    cMw.ExecuteNonQuery()
-                    cMw.Connection.Close()
+                    Try
+                        cMw.ExecuteNonQuery()
+                    Finally
+                        cMw.Connection.Close()
+                    End Try
                     ' Reset so the next row's statement isn't appended to this one.
                     sSQL = ""
                 Next
