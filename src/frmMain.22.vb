@@ -126,10 +126,10 @@ Partial Public Class frmMain
                     cmm.Parameters.Add(New SqlParameter("@Race", SqlDbType.VarChar, 10))
                     cmm.Parameters("@Race").Value = dr("Race").ToString
                     cmm.Parameters.Add(New SqlParameter("@DOB", SqlDbType.DateTime, 4))
-                    ' CDate, CDec, CDbl and CInt throw on DBNull or an empty string. One bad row
-                    ' therefore stops every remaining insert, the deletion pass and the counter
-                    ' validation.
-                    cmm.Parameters("@DOB").Value = CDate(dr("DOB"))
+                    ' A DBNull is passed on as a database null. CDate, CDec, CDbl and CInt still
+                    ' throw on an empty string, and one such row stops every remaining insert, the
+                    ' deletion pass and the counter validation.
+                    cmm.Parameters("@DOB").Value = If(IsDBNull(dr("DOB")), CObj(DBNull.Value), CDate(dr("DOB")))
                     cmm.Parameters.Add(New SqlParameter("@Occupation", SqlDbType.VarChar, 10))
                     cmm.Parameters("@Occupation").Value = dr("Occupation").ToString
                     cmm.Parameters.Add(New SqlParameter("@MaritalStatus", SqlDbType.VarChar, 1))
@@ -139,11 +139,11 @@ Partial Public Class frmMain
                     cmm.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
                     cmm.Parameters("@CreateBy").Value = dr("CreateBy").ToString
                     cmm.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
-                    cmm.Parameters("@CreateDate").Value = CDate(dr("CreateDate"))
+                    cmm.Parameters("@CreateDate").Value = If(IsDBNull(dr("CreateDate")), CObj(DBNull.Value), CDate(dr("CreateDate")))
                     cmm.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
                     cmm.Parameters("@EditBy").Value = dr("EditBy").ToString
                     cmm.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
-                    cmm.Parameters("@EditDate").Value = CDate(dr("EditDate"))
+                    cmm.Parameters("@EditDate").Value = If(IsDBNull(dr("EditDate")), CObj(DBNull.Value), CDate(dr("EditDate")))
                     cmm.Parameters.Add(New SqlParameter("@SalesPerson", SqlDbType.VarChar, 10))
                     cmm.Parameters("@SalesPerson").Value = dr("SalesPerson").ToString
                     cmm.Parameters.Add(New SqlParameter("@Gender", SqlDbType.VarChar, 1))
@@ -167,29 +167,29 @@ Partial Public Class frmMain
                     cmm.Parameters.Add(New SqlParameter("@PointMethod", SqlDbType.VarChar, 1))
                     cmm.Parameters("@PointMethod").Value = dr("PointMethod").ToString
                     cmm.Parameters.Add(New SqlParameter("@PriceCode", SqlDbType.Int, 8))
-                    cmm.Parameters("@PriceCode").Value = CInt(dr("PriceCode").ToString)
+                    cmm.Parameters("@PriceCode").Value = If(IsDBNull(dr("PriceCode")), CObj(DBNull.Value), CInt(dr("PriceCode").ToString))
                     cmm.Parameters.Add(New SqlParameter("@CustomerDiscount1", SqlDbType.Money, 9))
-                    cmm.Parameters("@CustomerDiscount1").Value = CDec(dr("CustomerDiscount1"))
+                    cmm.Parameters("@CustomerDiscount1").Value = If(IsDBNull(dr("CustomerDiscount1")), CObj(DBNull.Value), CDec(dr("CustomerDiscount1")))
                     cmm.Parameters.Add(New SqlParameter("@CustomerDiscount2", SqlDbType.Money, 9))
-                    cmm.Parameters("@CustomerDiscount2").Value = CDec(dr("CustomerDiscount2"))
+                    cmm.Parameters("@CustomerDiscount2").Value = If(IsDBNull(dr("CustomerDiscount2")), CObj(DBNull.Value), CDec(dr("CustomerDiscount2")))
                     cmm.Parameters.Add(New SqlParameter("@CustomerDiscount3", SqlDbType.Money, 9))
-                    cmm.Parameters("@CustomerDiscount3").Value = CDec(dr("CustomerDiscount3"))
+                    cmm.Parameters("@CustomerDiscount3").Value = If(IsDBNull(dr("CustomerDiscount3")), CObj(DBNull.Value), CDec(dr("CustomerDiscount3")))
                     cmm.Parameters.Add(New SqlParameter("@CustomerDiscount4", SqlDbType.Money, 9))
-                    cmm.Parameters("@CustomerDiscount4").Value = CDec(dr("CustomerDiscount4"))
+                    cmm.Parameters("@CustomerDiscount4").Value = If(IsDBNull(dr("CustomerDiscount4")), CObj(DBNull.Value), CDec(dr("CustomerDiscount4")))
                     cmm.Parameters.Add(New SqlParameter("@CardGroup", SqlDbType.VarChar, 10))
                     cmm.Parameters("@CardGroup").Value = dr("CardGroup").ToString
                     cmm.Parameters.Add(New SqlParameter("@CustomerTermID", SqlDbType.VarChar, 10))
                     cmm.Parameters("@CustomerTermID").Value = dr("CustomerTermID").ToString
                     cmm.Parameters.Add(New SqlParameter("@JoinDate", SqlDbType.DateTime, 4))
-                    cmm.Parameters("@JoinDate").Value = CDate(dr("JoinDate"))
+                    cmm.Parameters("@JoinDate").Value = If(IsDBNull(dr("JoinDate")), CObj(DBNull.Value), CDate(dr("JoinDate")))
                     cmm.Parameters.Add(New SqlParameter("@ExpireDate", SqlDbType.DateTime, 4))
-                    cmm.Parameters("@ExpireDate").Value = CDate(dr("ExpireDate"))
+                    cmm.Parameters("@ExpireDate").Value = If(IsDBNull(dr("ExpireDate")), CObj(DBNull.Value), CDate(dr("ExpireDate")))
                     cmm.Parameters.Add(New SqlParameter("@MarriageDate", SqlDbType.DateTime, 4))
-                    cmm.Parameters("@MarriageDate").Value = CDate(dr("MarriageDate"))
+                    cmm.Parameters("@MarriageDate").Value = If(IsDBNull(dr("MarriageDate")), CObj(DBNull.Value), CDate(dr("MarriageDate")))
                     cmm.Parameters.Add(New SqlParameter("@PointBal1", SqlDbType.Float, 6))
-                    cmm.Parameters("@PointBal1").Value = CDbl(dr("PointBal1"))
+                    cmm.Parameters("@PointBal1").Value = If(IsDBNull(dr("PointBal1")), CObj(DBNull.Value), CDbl(dr("PointBal1")))
                     cmm.Parameters.Add(New SqlParameter("@PointBal2", SqlDbType.Float, 6))
-                    cmm.Parameters("@PointBal2").Value = CDbl(dr("PointBal2"))
+                    cmm.Parameters("@PointBal2").Value = If(IsDBNull(dr("PointBal2")), CObj(DBNull.Value), CDbl(dr("PointBal2")))
                     cmm.Parameters.Add(New SqlParameter("@Notes", SqlDbType.Text))
                     cmm.Parameters("@Notes").Value = dr("Notes").ToString
                     cmm.Parameters.Add(New SqlParameter("@Active", SqlDbType.NVarChar, 10))
@@ -203,8 +203,11 @@ Partial Public Class frmMain
                     ' The connection is opened and closed around each insert, so conn must be
                     ' closed when the loop starts.
                     conn.Open()
-                    cmm.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        cmm.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
                     sSQL = ""
                 Next
                 lstLog.Items.Add("Update Customer Record Completed..." & Now.ToLongTimeString)
@@ -293,14 +296,14 @@ Partial Public Class frmMain
             If iCount > 0 Then
                 Dim dr As DataRow
                 For Each dr In Me.POSTCC.TCSalesConfirmRequestRepost.Rows
-                    ' The server request is deleted before the local update runs. If the update
-                    ' then fails, the request is already gone, and the remaining rows are skipped
-                    ' by the catch.
-                    ExecServerSQLCommand("Delete From AcConfirmSalesRequestReSync Where Counter=" & stQuotedStr(sDownCounter) & " And Terminal=" & stQuotedStr(dr("Terminal").ToString))
+                    ' The local update runs before the server request is deleted. If the update
+                    ' fails, the request stays on the server for the next run, and the remaining
+                    ' rows are skipped by the catch.
                     ' Between includes both DateFrom and DateTo. IsSync = 'N' with ReSync = 'Y'
                     ' marks the sales to be sent again.
                     ExecuteSQLStmt("Update AcCSM Set IsSync='N' , ReSync='Y' Where Terminal=" & stQuotedStr(dr("Terminal").ToString) & _
                                    " And DocumentDate Between " & stSqlDateTime(CDate(dr("DateFrom"))) & " And " & stSqlDateTime(CDate(dr("DateTo"))))
+                    ExecServerSQLCommand("Delete From AcConfirmSalesRequestReSync Where Counter=" & stQuotedStr(sDownCounter) & " And Terminal=" & stQuotedStr(dr("Terminal").ToString))
                 Next
                 lstLog.Items.Add("Checking Confirmation Sales Completed..." & Now.ToLongTimeString)
             End If
