@@ -46,8 +46,11 @@ Partial Public Class frmMain
                     ' Each insert opens and closes the shared connection, so conn must be closed
                     ' before this loop starts.
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                 Next
             End If
             lstLog.Items.Add("Update POS Modifier Group Completed..." & Now.ToLongTimeString)
@@ -77,8 +80,11 @@ Partial Public Class frmMain
                     cmd.Parameters.AddWithValue("@Price", dr("Price"))
                     cmd.Parameters.AddWithValue("@Barcode", dr("Barcode").ToString)
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                 Next
             End If
             lstLog.Items.Add("Update POS Modifier Completed..." & Now.ToLongTimeString)
@@ -128,8 +134,11 @@ Partial Public Class frmMain
                     cmd.Parameters.AddWithValue("@ModifierGroupQty", dr("ModifierGroupQty"))
                     cmd.Parameters.AddWithValue("@NextModifierGroup", dr("NextModifierGroup").ToString)
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                 Next
             End If
             lstLog.Items.Add("Update POS Modifier Item Completed..." & Now.ToLongTimeString)
@@ -210,8 +219,11 @@ Partial Public Class frmMain
 
                     Me.Refresh()
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                     sSql = ""
                     ' Runs after the insert for each group, so a group that appears in several
                     ' rows is simply set to 'Y' again.
@@ -293,8 +305,11 @@ Partial Public Class frmMain
                         cmd.Parameters("@IsUse").Value = dr("IsUse").ToString
 
                         cmd.Connection.Open()
-                        cmd.ExecuteNonQuery()
-                        cmd.Connection.Close()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            cmd.Connection.Close()
+                        End Try
                         sSql = ""
                     End If
                 Next

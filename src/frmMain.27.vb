@@ -190,8 +190,11 @@ Partial Public Class frmMain
 
                     Me.Refresh()
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                     ' Runs after the insert for each group, so a group that appears in several
                     ' rows is simply set to 'Y' again.
                     ExecuteSQLParams("Update AcCard Set IsCardGroupDisc = @p0 Where CardGroup = @p1", "Y", dr("CardGroup").ToString)
