@@ -93,10 +93,9 @@ Partial Public Class frmMain
                                                                                           drUpdate.Item("EditDate")})
                 ' Runs only after Execute returns without an exception, so a row the server
                 ' rejected stays 'N' and is sent again next run. The row is matched on DocumentNo,
-                ' ItemNo and EditDate together. A null EditDate makes CDate throw, and that row is
-                ' then logged and never marked.
+                ' ItemNo and EditDate together. A null EditDate is matched with Is Null.
                 ExecuteSQLStmt("Update AcAuditTrack set IsSync = 'Y' Where DocumentNo = " & stQuotedStr(drUpdate.Item("DocumentNo").ToString) & " And ItemNo=" _
-                & drUpdate.Item("ItemNo").ToString & " And EditDate = " & stSqlDateTime(CDate(drUpdate.Item("EditDate"))))
+                & drUpdate.Item("ItemNo").ToString & " And " & If(IsDBNull(drUpdate.Item("EditDate")), "EditDate Is Null", "EditDate = " & stSqlDateTime(CDate(drUpdate.Item("EditDate")))))
             Catch ex As Exception
                 ' Each row has its own Try, so one failure is logged and the loop moves on to the
                 ' next row.
@@ -166,7 +165,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Sends unsynced audit-trail detail rows through Insert_AcAuditTrailD and marks them synced by
-    ''' ItemNo. Its error log line uses the same text as the header upload.
+    ''' DocumentNo and ItemNo. Its error log line uses the same text as the header upload.
     ''' </summary>
     Private Sub UploadAuditTrailDetail()
         Dim sSQLStr As String
@@ -213,9 +212,9 @@ Partial Public Class frmMain
                                                                                             drUpdate.Item("DeleteType").ToString, _
                                                                                             drUpdate.Item("CreateDate").ToString, _
                                                                                             drUpdate.Item("UserCode").ToString})
-                ' Matches on ItemNo alone, so every unsynced detail row sharing this ItemNo is
-                ' marked, whatever its DocumentNo.
-                ExecuteSQLStmt("Update AcAuditTrailD Set IsSync = 'Y' Where Itemno= " & stQuotedStr(drUpdate.Item("Itemno").ToString))
+                ' Matches on DocumentNo and ItemNo together, so only this document's detail row
+                ' with this ItemNo is marked.
+                ExecuteSQLStmt("Update AcAuditTrailD Set IsSync = 'Y' Where DocumentNo = " & stQuotedStr(drUpdate.Item("DocumentNo").ToString) & " And Itemno= " & stQuotedStr(drUpdate.Item("Itemno").ToString))
             Catch ex As Exception
                 ' The row stays unsynced and is retried on the next run.
                 lstLog.Items.Add("Upload Error on Audit Trail Record - " & ex.ToString)
