@@ -78,8 +78,11 @@ Partial Public Class frmMain
                     ' The shared connection must be closed on entry, because it is opened and
                     ' closed once per row.
                     conn.Open()
-                    cmd.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
                     ' The insert text is built by concatenation, so it must be reset here. Without
                     ' the reset, the next row's command would contain two INSERT statements with
                     ' duplicate parameter names.
@@ -289,8 +292,11 @@ Partial Public Class frmMain
                     cmd.Parameters("@EditDate").Value = CDate(dr("EditDate"))
                     Me.Refresh()
                     cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        cmd.Connection.Close()
+                    End Try
                     ' The insert text is cleared so that the next row builds a single INSERT.
                     sSQL = ""
                 Next
