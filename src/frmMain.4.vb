@@ -77,7 +77,7 @@ Partial Public Class frmMain
 
             'Update AcStkAll from AcStkPicpath to correct the PicturePath (one item can has more than 1 same Barcode)
             ExecuteSQLStmt("Update AcStkAll Set picturepath = " + _
-            "(Select PicturePath from AcStkPicPath Where " + _
+            "(Select Top 1 PicturePath from AcStkPicPath Where " + _
             "AcStkPicPath.Barcode = AcStkall.barcode) Where " + _
             "Exists (Select AcStkPicPath.PicturePath From " + _
             "AcStkPicPath Where AcStkPicPath.Barcode = " + _
@@ -351,8 +351,11 @@ Partial Public Class frmMain
                     ' The connection is opened and closed around each insert. conn must be closed
                     ' when the loop starts, since Open throws on an open connection.
                     conn.Open()
-                    sqlComm.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        sqlComm.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
                     ' Reset so the next row starts a fresh INSERT.
                     vSql = ""
 
@@ -371,7 +374,7 @@ Partial Public Class frmMain
                 Next
 
                 'Update AcStkAll from AcStkpicpath to correct the PicturePath(It is because, update will overwrite the existing photo)
-                ExecuteSQLStmt("Update AcStkAll Set picturepath = (Select PicturePath from AcStkPicPath Where " + _
+                ExecuteSQLStmt("Update AcStkAll Set picturepath = (Select Top 1 PicturePath from AcStkPicPath Where " + _
                                 "AcStkPicPath.Barcode = AcStkall.barcode)")
 
                 lstLog.Items.Add("Update Stock Item Completed..." & Now.ToLongTimeString)
