@@ -57,8 +57,11 @@ Partial Public Class frmMain
                         cmd.Parameters.Add(New SqlParameter("@code", SqlDbType.VarChar, 10))
                         cmd.Parameters("@code").Value = eachRow("Code").ToString()
                         conn.Open()
-                        cmd.ExecuteNonQuery()
-                        conn.Close()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            conn.Close()
+                        End Try
                         tmpflag = ""
                     Else
                         strSQL = " Insert Into AcCat(code, Description,CreateDate,CreateBy,EditDate,EditBy)"
@@ -78,8 +81,11 @@ Partial Public Class frmMain
                         cmd.Parameters("@EditBy").Value = eachRow("EditBy").ToString()
 
                         conn.Open()
-                        cmd.ExecuteNonQuery()
-                        conn.Close()
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            conn.Close()
+                        End Try
                     End If
                     Me.Refresh()
                 Next
@@ -131,43 +137,51 @@ Partial Public Class frmMain
             If irec > 0 Then
                 For Each eachRow As DataRow In POSMisc.Tables("AcBrand").Rows
                     icnt = icnt + 1
-                    ' In incremental mode a changed brand is replaced by deleting its code and
-                    ' inserting the server row, so its create fields also come from the server.
-                    If Not chkDownloadAll.Checked Then
-                        strSQL = "Delete From AcBrand Where code = @Code"
-                        Dim cmddelete As SqlCommand
-                        cmddelete = New SqlCommand(strSQL, conn)
-                        cmddelete.Parameters.Add(New SqlParameter("@Code", SqlDbType.VarChar, 10))
-                        cmddelete.Parameters("@Code").Value = eachRow("Code").ToString
-                        cmddelete.Connection.Open()
-                        cmddelete.ExecuteNonQuery()
-                        cmddelete.Connection.Close()
-                    End If
-                    strSQL1 = strSQL1 & " Insert Into AcBrand(code, Description,CreateBy,CreateDate,EditBy,EditDate)"
-                    strSQL1 = strSQL1 & " VALUES(@code, @Description,@CreateBy,@CreateDate,@EditBy,@EditDate)"
-                    cmd = New SqlCommand(strSQL1, conn)
+                    Dim tran As SqlTransaction = Nothing
+                    Try
+                        ' In incremental mode a changed brand is replaced by deleting its code and
+                        ' inserting the server row, so its create fields also come from the server.
+                        If Not chkDownloadAll.Checked Then
+                            strSQL = "Delete From AcBrand Where code = @Code"
+                            Dim cmddelete As SqlCommand
+                            cmddelete = New SqlCommand(strSQL, conn)
+                            cmddelete.Parameters.Add(New SqlParameter("@Code", SqlDbType.VarChar, 10))
+                            cmddelete.Parameters("@Code").Value = eachRow("Code").ToString
+                            cmddelete.Connection.Open()
+                            tran = cmddelete.Connection.BeginTransaction()
+                            cmddelete.Transaction = tran
+                            cmddelete.ExecuteNonQuery()
+                        End If
+                        strSQL1 = strSQL1 & " Insert Into AcBrand(code, Description,CreateBy,CreateDate,EditBy,EditDate)"
+                        strSQL1 = strSQL1 & " VALUES(@code, @Description,@CreateBy,@CreateDate,@EditBy,@EditDate)"
+                        cmd = New SqlCommand(strSQL1, conn)
 
-                    cmd.Parameters.Add(New SqlParameter("@code", SqlDbType.VarChar, 10))
-                    cmd.Parameters("@code").Value = eachRow("Code").ToString
-                    cmd.Parameters.Add(New SqlParameter("@Description", SqlDbType.VarChar, 100))
-                    cmd.Parameters("@Description").Value = eachRow("Description").ToString
+                        cmd.Parameters.Add(New SqlParameter("@code", SqlDbType.VarChar, 10))
+                        cmd.Parameters("@code").Value = eachRow("Code").ToString
+                        cmd.Parameters.Add(New SqlParameter("@Description", SqlDbType.VarChar, 100))
+                        cmd.Parameters("@Description").Value = eachRow("Description").ToString
 
-                    cmd.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
-                    cmd.Parameters("@CreateBy").Value = eachRow("CreateBy").ToString
-                    cmd.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@CreateDate").Value = CDate(eachRow("CreateDate"))
+                        cmd.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
+                        cmd.Parameters("@CreateBy").Value = eachRow("CreateBy").ToString
+                        cmd.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
+                        cmd.Parameters("@CreateDate").Value = CDate(eachRow("CreateDate"))
 
-                    cmd.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
-                    cmd.Parameters("@EditBy").Value = eachRow("EditBy").ToString
-                    cmd.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@EditDate").Value = CDate(eachRow("EditDate"))
-                    Me.Refresh()
-                    cmd.Connection.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Connection.Close()
-                    ' Reset because the statement is built by appending; without it, the next
-                    ' row's command would hold two INSERTs.
-                    strSQL1 = ""
+                        cmd.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
+                        cmd.Parameters("@EditBy").Value = eachRow("EditBy").ToString
+                        cmd.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
+                        cmd.Parameters("@EditDate").Value = CDate(eachRow("EditDate"))
+                        Me.Refresh()
+                        If tran Is Nothing Then cmd.Connection.Open()
+                        cmd.Transaction = tran
+                        cmd.ExecuteNonQuery()
+                        If tran IsNot Nothing Then tran.Commit()
+                        cmd.Connection.Close()
+                        ' Reset because the statement is built by appending; without it, the next
+                        ' row's command would hold two INSERTs.
+                        strSQL1 = ""
+                    Finally
+                        conn.Close()
+                    End Try
                 Next
                 lstLog.Items.Add("Update Stock Brand Completed..." & Now.ToLongTimeString)
             End If

@@ -1,6 +1,7 @@
 ' SQL Server stand-in (not the real product): one client connection speaking TDS 7.4 the way Mono's
-' System.Data.SqlClient does it (PRELOGIN without encryption, LOGIN7, SQLBatch, RPC sp_executesql), running
-' every statement on the connection's SQLite database and answering with result sets, row counts or errors.
+' System.Data.SqlClient does it (PRELOGIN without encryption, LOGIN7, SQLBatch, RPC sp_executesql,
+' transaction manager requests), running every statement on the connection's SQLite database and answering
+' with result sets, row counts or errors.
 Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Runtime.InteropServices
@@ -9,6 +10,7 @@ Imports Mono.Data.Sqlite
 Friend Class TdsSession
     Private ReadOnly client As TcpClient, ns As NetworkStream, dataDir As String
     Private db As SqliteConnection
+    Private transactionId As Long, inTransaction As Boolean
     Private ReadOnly buf As New MemoryStream
     Private ReadOnly w As New BinaryWriter(buf, Encoding.Unicode)
     ' SQL_Latin1_General_CP1_CI_AS: LCID 1033, ignore case/kana/width, sort id 52 (code page 1252)
@@ -55,6 +57,7 @@ Friend Class TdsSession
                         Execute(Encoding.Unicode.GetString(msg, hdr, msg.Length - hdr), Nothing, False)
                     Case 3 : Rpc(msg)
                     Case 6 : Done(&HFD, &H20, 0)
+                    Case 14 : TransactionRequest(msg)
                     Case Else : Done(&HFD, 0, 0)
                 End Select
                 w.Flush()
@@ -139,6 +142,36 @@ Friend Class TdsSession
     Private Sub EnvChange(type As Byte, newValue As String, oldValue As String)
         w.Write(CByte(&HE3)) : w.Write(CUShort(1 + 2 + (newValue.Length + oldValue.Length) * 2))
         w.Write(type) : WriteB(newValue) : WriteB(oldValue)
+    End Sub
+
+    ' ---------------------------------------------------------------- transactions
+    ''' <summary>
+    ''' SqlTransaction's begin, commit and rollback arrive as transaction manager requests: they run
+    ''' BEGIN, COMMIT or ROLLBACK on the SQLite database and answer with the ENVCHANGE that carries the
+    ''' transaction's 8-byte descriptor.
+    ''' </summary>
+    Private Sub TransactionRequest(m As Byte())
+        Dim request = BitConverter.ToUInt16(m, BitConverter.ToInt32(m, 0))  ' after ALL_HEADERS
+        Dim sql = If(request = 5, "BEGIN", If(request = 7, "COMMIT", If(request = 8, "ROLLBACK", "")))
+        Try
+            If sql <> "" AndAlso (request = 5) <> inTransaction Then
+                Using cmd As New SqliteCommand(sql, db)
+                    cmd.ExecuteNonQuery()
+                End Using
+                inTransaction = (request = 5)
+            End If
+        Catch ex As Exception
+            WriteError(ex.Message)
+            Done(&HFD, 2, 0)
+            Return
+        End Try
+        If sql <> "" Then
+            If request = 5 Then transactionId += 1
+            Dim id = BitConverter.GetBytes(transactionId)
+            w.Write(CByte(&HE3)) : w.Write(CUShort(1 + 1 + 8 + 1)) : w.Write(CByte(If(request = 5, 8, request + 2)))
+            If request = 5 Then w.Write(CByte(8)) : w.Write(id) : w.Write(CByte(0)) Else w.Write(CByte(0)) : w.Write(CByte(8)) : w.Write(id)
+        End If
+        Done(&HFD, 0, 0)
     End Sub
 
     ' ---------------------------------------------------------------- RPC
