@@ -107,10 +107,9 @@ Partial Public Class frmMain
                     mySQLCmd.Parameters.Add(New SqlParameter("@Race", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@Race").Value = CardRow("Race").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@DOB", SqlDbType.DateTime, 4))
-                    ' CDate throws on a DBNull value. One card with an empty date stops the loop,
-                    ' and the cards after it are not inserted. CDec and CDbl below behave the
-                    ' same.
-                    mySQLCmd.Parameters("@DOB").Value = CDate(CardRow("DOB"))
+                    ' CDate throws on a DBNull value, so an empty date is passed on as DBNull.
+                    ' CDec and CDbl below are handled the same way.
+                    mySQLCmd.Parameters("@DOB").Value = If(IsDBNull(CardRow("DOB")), DBNull.Value, CObj(CDate(CardRow("DOB"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@Occupation", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@Occupation").Value = CardRow("Occupation").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@MaritalStatus", SqlDbType.VarChar, 1))
@@ -120,11 +119,11 @@ Partial Public Class frmMain
                     mySQLCmd.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@CreateBy").Value = CardRow("CreateBy").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
-                    mySQLCmd.Parameters("@CreateDate").Value = CDate(CardRow("CreateDate"))
+                    mySQLCmd.Parameters("@CreateDate").Value = If(IsDBNull(CardRow("CreateDate")), DBNull.Value, CObj(CDate(CardRow("CreateDate"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@EditBy").Value = CardRow("EditBy").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
-                    mySQLCmd.Parameters("@EditDate").Value = CDate(CardRow("EditDate"))
+                    mySQLCmd.Parameters("@EditDate").Value = If(IsDBNull(CardRow("EditDate")), DBNull.Value, CObj(CDate(CardRow("EditDate"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@SalesPerson", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@SalesPerson").Value = CardRow("SalesPerson").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@Gender", SqlDbType.VarChar, 1))
@@ -148,31 +147,31 @@ Partial Public Class frmMain
                     mySQLCmd.Parameters.Add(New SqlParameter("@PointMethod", SqlDbType.VarChar, 1))
                     mySQLCmd.Parameters("@PointMethod").Value = CardRow("PointMethod").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@PriceCode", SqlDbType.Int, 8))
-                    ' Goes through ToString first, so a DBNull PriceCode becomes "" and CInt
-                    ' throws, with the same effect as a null date.
-                    mySQLCmd.Parameters("@PriceCode").Value = CInt(CardRow("PriceCode").ToString)
+                    ' Goes through ToString first, so a DBNull PriceCode would become "" and CInt
+                    ' would throw; it is passed on as DBNull instead, like a null date.
+                    mySQLCmd.Parameters("@PriceCode").Value = If(IsDBNull(CardRow("PriceCode")), DBNull.Value, CObj(CInt(CardRow("PriceCode").ToString)))
                     mySQLCmd.Parameters.Add(New SqlParameter("@CustomerDiscount1", SqlDbType.Money, 9))
-                    mySQLCmd.Parameters("@CustomerDiscount1").Value = CDec(CardRow("CustomerDiscount1"))
+                    mySQLCmd.Parameters("@CustomerDiscount1").Value = If(IsDBNull(CardRow("CustomerDiscount1")), DBNull.Value, CObj(CDec(CardRow("CustomerDiscount1"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@CustomerDiscount2", SqlDbType.Money, 9))
-                    mySQLCmd.Parameters("@CustomerDiscount2").Value = CDec(CardRow("CustomerDiscount2"))
+                    mySQLCmd.Parameters("@CustomerDiscount2").Value = If(IsDBNull(CardRow("CustomerDiscount2")), DBNull.Value, CObj(CDec(CardRow("CustomerDiscount2"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@CustomerDiscount3", SqlDbType.Money, 9))
-                    mySQLCmd.Parameters("@CustomerDiscount3").Value = CDec(CardRow("CustomerDiscount3"))
+                    mySQLCmd.Parameters("@CustomerDiscount3").Value = If(IsDBNull(CardRow("CustomerDiscount3")), DBNull.Value, CObj(CDec(CardRow("CustomerDiscount3"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@CustomerDiscount4", SqlDbType.Money, 9))
-                    mySQLCmd.Parameters("@CustomerDiscount4").Value = CDec(CardRow("CustomerDiscount4"))
+                    mySQLCmd.Parameters("@CustomerDiscount4").Value = If(IsDBNull(CardRow("CustomerDiscount4")), DBNull.Value, CObj(CDec(CardRow("CustomerDiscount4"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@CardGroup", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@CardGroup").Value = CardRow("CardGroup").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@CustomerTermID", SqlDbType.VarChar, 10))
                     mySQLCmd.Parameters("@CustomerTermID").Value = CardRow("CustomerTermID").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@JoinDate", SqlDbType.DateTime, 4))
-                    mySQLCmd.Parameters("@JoinDate").Value = CDate(CardRow("JoinDate"))
+                    mySQLCmd.Parameters("@JoinDate").Value = If(IsDBNull(CardRow("JoinDate")), DBNull.Value, CObj(CDate(CardRow("JoinDate"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@ExpireDate", SqlDbType.DateTime, 4))
-                    mySQLCmd.Parameters("@ExpireDate").Value = CDate(CardRow("ExpireDate"))
+                    mySQLCmd.Parameters("@ExpireDate").Value = If(IsDBNull(CardRow("ExpireDate")), DBNull.Value, CObj(CDate(CardRow("ExpireDate"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@MarriageDate", SqlDbType.DateTime, 4))
-                    mySQLCmd.Parameters("@MarriageDate").Value = CDate(CardRow("MarriageDate"))
+                    mySQLCmd.Parameters("@MarriageDate").Value = If(IsDBNull(CardRow("MarriageDate")), DBNull.Value, CObj(CDate(CardRow("MarriageDate"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@PointBal1", SqlDbType.Float, 6))
-                    mySQLCmd.Parameters("@PointBal1").Value = CDbl(CardRow("PointBal1"))
+                    mySQLCmd.Parameters("@PointBal1").Value = If(IsDBNull(CardRow("PointBal1")), DBNull.Value, CObj(CDbl(CardRow("PointBal1"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@PointBal2", SqlDbType.Float, 6))
-                    mySQLCmd.Parameters("@PointBal2").Value = CDbl(CardRow("PointBal2"))
+                    mySQLCmd.Parameters("@PointBal2").Value = If(IsDBNull(CardRow("PointBal2")), DBNull.Value, CObj(CDbl(CardRow("PointBal2"))))
                     mySQLCmd.Parameters.Add(New SqlParameter("@Notes", SqlDbType.Text))
                     mySQLCmd.Parameters("@Notes").Value = CardRow("Notes").ToString
                     mySQLCmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.NVarChar, 10))
@@ -199,8 +198,11 @@ Partial Public Class frmMain
                     ' The connection is opened and closed once per row. It must be closed on
                     ' entry, because Open on an already open SqlConnection throws.
                     conn.Open()
-                    mySQLCmd.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        mySQLCmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
 
                     sSQL = ""
 
