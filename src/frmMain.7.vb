@@ -57,7 +57,7 @@ Partial Public Class frmMain
             ' out of this one.
             POSCustomer.Clear()
             ' Only a full download with chkCustomer unchecked empties AcCard. With chkCustomer
-            ' checked, existing cards stay and only CASH is removed before the inserts below.
+            ' checked, existing cards stay; CASH is removed here and each downloaded card by Code below.
             If chkDownloadAll.Checked And chkCustomer.CheckState = CheckState.Unchecked Then
                 Call ExecuteSQLStmt("Truncate Table AcCard")
             End If
@@ -87,15 +87,16 @@ Partial Public Class frmMain
             Refresh()
 
 
-            ' In full mode no per-row delete happens. The loop relies on the truncate or the CASH
-            ' delete above to make room for each insert.
+            ' In full mode with chkCustomer unchecked no per-row delete happens. The loop relies on
+            ' the truncate above to make room for each insert.
             If x > 0 Then
                 For Each dRow In POSCustomer.Tables("PosCustomer").Rows
                     ctr += 1
-                    ' In incremental mode each downloaded card is deleted by Code and then
+                    ' In incremental mode, or in full mode with chkCustomer checked, each downloaded
+                    ' card is deleted by Code and then
                     ' inserted. Together the two steps act as an update, or as a plain insert when
                     ' the card is new locally.
-                    If chkDownloadAll.Checked = False Then
+                    If chkDownloadAll.Checked = False OrElse chkCustomer.CheckState <> CheckState.Unchecked Then
                         DeleteCardByCode(dRow.Item("Code").ToString)
                     End If
 
@@ -140,10 +141,9 @@ Partial Public Class frmMain
                     cmd.Parameters.Add(New SqlParameter("@Race", SqlDbType.VarChar, 10))
                     cmd.Parameters("@Race").Value = dRow.Item("Race").ToString
                     cmd.Parameters.Add(New SqlParameter("@DOB", SqlDbType.DateTime, 4))
-                    ' A DBNull in this or any other date, money or float column makes CType throw.
-                    ' The run then stops at that row, and the rows inserted before it stay in
-                    ' AcCard.
-                    cmd.Parameters("@DOB").Value = CType(dRow.Item("DOB"), Date)
+                    ' A DBNull in this or any other date, money or float column is passed on as a
+                    ' database null.
+                    cmd.Parameters("@DOB").Value = If(IsDBNull(dRow.Item("DOB")), DBNull.Value, CObj(CType(dRow.Item("DOB"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@Occupation", SqlDbType.VarChar, 10))
                     cmd.Parameters("@Occupation").Value = dRow.Item("Occupation").ToString
                     cmd.Parameters.Add(New SqlParameter("@MaritalStatus", SqlDbType.VarChar, 1))
@@ -153,11 +153,11 @@ Partial Public Class frmMain
                     cmd.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
                     cmd.Parameters("@CreateBy").Value = dRow.Item("CreateBy").ToString
                     cmd.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@CreateDate").Value = CType(dRow.Item("CreateDate"), Date)
+                    cmd.Parameters("@CreateDate").Value = If(IsDBNull(dRow.Item("CreateDate")), DBNull.Value, CObj(CType(dRow.Item("CreateDate"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
                     cmd.Parameters("@EditBy").Value = dRow.Item("EditBy").ToString
                     cmd.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@EditDate").Value = CType(dRow.Item("EditDate"), Date)
+                    cmd.Parameters("@EditDate").Value = If(IsDBNull(dRow.Item("EditDate")), DBNull.Value, CObj(CType(dRow.Item("EditDate"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@SalesPerson", SqlDbType.VarChar, 10))
                     cmd.Parameters("@SalesPerson").Value = dRow.Item("SalesPerson").ToString
                     cmd.Parameters.Add(New SqlParameter("@Gender", SqlDbType.VarChar, 1))
@@ -182,30 +182,30 @@ Partial Public Class frmMain
                     cmd.Parameters("@PointMethod").Value = dRow.Item("PointMethod").ToString
                     cmd.Parameters.Add(New SqlParameter("@PriceCode", SqlDbType.Int, 8))
                     ' PriceCode goes through its string form, so an empty or non-numeric value
-                    ' also throws here.
-                    cmd.Parameters("@PriceCode").Value = CType(dRow.Item("PriceCode").ToString, Integer)
+                    ' throws here; a DBNull is passed on as a database null.
+                    cmd.Parameters("@PriceCode").Value = If(IsDBNull(dRow.Item("PriceCode")), DBNull.Value, CObj(CType(dRow.Item("PriceCode").ToString, Integer)))
                     cmd.Parameters.Add(New SqlParameter("@CustomerDiscount1", SqlDbType.Money, 9))
-                    cmd.Parameters("@CustomerDiscount1").Value = CType(dRow.Item("CustomerDiscount1"), Decimal)
+                    cmd.Parameters("@CustomerDiscount1").Value = If(IsDBNull(dRow.Item("CustomerDiscount1")), DBNull.Value, CObj(CType(dRow.Item("CustomerDiscount1"), Decimal)))
                     cmd.Parameters.Add(New SqlParameter("@CustomerDiscount2", SqlDbType.Money, 9))
-                    cmd.Parameters("@CustomerDiscount2").Value = CType(dRow.Item("CustomerDiscount2"), Decimal)
+                    cmd.Parameters("@CustomerDiscount2").Value = If(IsDBNull(dRow.Item("CustomerDiscount2")), DBNull.Value, CObj(CType(dRow.Item("CustomerDiscount2"), Decimal)))
                     cmd.Parameters.Add(New SqlParameter("@CustomerDiscount3", SqlDbType.Money, 9))
-                    cmd.Parameters("@CustomerDiscount3").Value = CType(dRow.Item("CustomerDiscount3"), Decimal)
+                    cmd.Parameters("@CustomerDiscount3").Value = If(IsDBNull(dRow.Item("CustomerDiscount3")), DBNull.Value, CObj(CType(dRow.Item("CustomerDiscount3"), Decimal)))
                     cmd.Parameters.Add(New SqlParameter("@CustomerDiscount4", SqlDbType.Money, 9))
-                    cmd.Parameters("@CustomerDiscount4").Value = CType(dRow.Item("CustomerDiscount4"), Decimal)
+                    cmd.Parameters("@CustomerDiscount4").Value = If(IsDBNull(dRow.Item("CustomerDiscount4")), DBNull.Value, CObj(CType(dRow.Item("CustomerDiscount4"), Decimal)))
                     cmd.Parameters.Add(New SqlParameter("@CardGroup", SqlDbType.VarChar, 10))
                     cmd.Parameters("@CardGroup").Value = dRow.Item("CardGroup").ToString
                     cmd.Parameters.Add(New SqlParameter("@CustomerTermID", SqlDbType.VarChar, 10))
                     cmd.Parameters("@CustomerTermID").Value = dRow.Item("CustomerTermID").ToString
                     cmd.Parameters.Add(New SqlParameter("@JoinDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@JoinDate").Value = CType(dRow.Item("JoinDate"), Date)
+                    cmd.Parameters("@JoinDate").Value = If(IsDBNull(dRow.Item("JoinDate")), DBNull.Value, CObj(CType(dRow.Item("JoinDate"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@ExpireDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@ExpireDate").Value = CType(dRow.Item("ExpireDate"), Date)
+                    cmd.Parameters("@ExpireDate").Value = If(IsDBNull(dRow.Item("ExpireDate")), DBNull.Value, CObj(CType(dRow.Item("ExpireDate"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@MarriageDate", SqlDbType.DateTime, 4))
-                    cmd.Parameters("@MarriageDate").Value = CType(dRow.Item("MarriageDate"), Date)
+                    cmd.Parameters("@MarriageDate").Value = If(IsDBNull(dRow.Item("MarriageDate")), DBNull.Value, CObj(CType(dRow.Item("MarriageDate"), Date)))
                     cmd.Parameters.Add(New SqlParameter("@PointBal1", SqlDbType.Float, 6))
-                    cmd.Parameters("@PointBal1").Value = CType(dRow.Item("PointBal1"), Double)
+                    cmd.Parameters("@PointBal1").Value = If(IsDBNull(dRow.Item("PointBal1")), DBNull.Value, CObj(CType(dRow.Item("PointBal1"), Double)))
                     cmd.Parameters.Add(New SqlParameter("@PointBal2", SqlDbType.Float, 6))
-                    cmd.Parameters("@PointBal2").Value = CType(dRow.Item("PointBal2"), Double)
+                    cmd.Parameters("@PointBal2").Value = If(IsDBNull(dRow.Item("PointBal2")), DBNull.Value, CObj(CType(dRow.Item("PointBal2"), Double)))
                     cmd.Parameters.Add(New SqlParameter("@Notes", SqlDbType.Text))
                     cmd.Parameters("@Notes").Value = dRow.Item("Notes").ToString
                     cmd.Parameters.Add(New SqlParameter("@Active", SqlDbType.NVarChar, 10))
@@ -234,10 +234,11 @@ Partial Public Class frmMain
                     ' The connection is opened and closed around each single statement, so conn
                     ' must be closed whenever this loop or DeleteCardByCode is entered.
                     conn.Open()
-
-                    cmd.ExecuteNonQuery()
-
-                    conn.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
 
                     ADOUpdate = ""
                 Next
