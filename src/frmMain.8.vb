@@ -132,8 +132,11 @@ Partial Public Class frmMain
 
                     ' The connection is opened and closed around each single insert.
                     conn.Open()
-                    cmd.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
                     ' sSQL is built by appending, so it must be reset after each row. Without the
                     ' reset, the next command would repeat every earlier insert.
                     sSQL = ""
@@ -256,8 +259,11 @@ Partial Public Class frmMain
                     cmd.Parameters("@Active").Value = ra("Active").ToString
 
                     conn.Open()
-                    cmd.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
 
                     sSQL = ""
                 Next
