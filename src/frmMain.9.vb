@@ -71,6 +71,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Any failure ends the loop; rows already written stay, as no transaction wraps them.
+            conn.Close()
             lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
         End Try
 
@@ -170,6 +171,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update Stock Group Completed..." + Now.ToLongTimeString)
             End If
         Catch ex As Exception
+            conn.Close()
             lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
         End Try
 
@@ -253,6 +255,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update Stock Group Completed..." + Now.ToLongTimeString)
             End If
         Catch ex As Exception
+            conn.Close()
             lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
         End Try
 
@@ -420,6 +423,7 @@ Partial Public Class frmMain
             ' Logged only when all five sections finished without an exception.
             lstLog.Items.Add("Update Fast Menu Completed..." + Now.ToLongTimeString)
         Catch ex As Exception
+            conn.Close()
             lstLog.Items.Add("Error Update Fast Menu Data " & ex.Message.ToString)
         End Try
 
