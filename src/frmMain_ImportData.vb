@@ -12,6 +12,8 @@ Partial Public Class frmMain
     Private Sub ImportStockData()
         Dim RowAffect As Integer
         Dim CommandLine() As String
+        Dim InFile As IO.StreamReader = Nothing
+        Dim InStru As IO.StreamReader = Nothing
         Try
             Dim RecCnt As Integer
             Dim StkTable As New DataTable
@@ -22,8 +24,8 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Stock Item File Not Found...")
                 Exit Sub
             End If
-            Dim InFile As New IO.StreamReader(txtImportDir.Text & "\AcStkAll.xml")
-            Dim InStru As New IO.StreamReader(txtImportDir.Text & "\AcStkAllCol.xml")
+            InFile = New IO.StreamReader(txtImportDir.Text & "\AcStkAll.xml")
+            InStru = New IO.StreamReader(txtImportDir.Text & "\AcStkAllCol.xml")
             Dim StrLine As String
             Dim RowCount As Integer
             Dim IndCnt As Integer
@@ -53,7 +55,7 @@ Partial Public Class frmMain
             ' Picture paths are not part of the export, so they are saved by barcode before
             ' AcStkAll is truncated and put back once the new rows are in. This must run before
             ' the truncate below.
-            ExecuteSQLStmt("Truncate Table AcStkPicPath ")
+            ExecuteSQLStmt("Delete from AcStkPicPath Where Barcode In (Select Barcode from AcStkAll)")
             ExecuteSQLStmt("Insert into AcStkPicPath Select Barcode,PicturePath from AcStkall Where Not picturepath Is null and not Picturepath =" & stQuotedStr(""))
 
             ExecuteSQLStmt("Truncate Table AcStkAll")
@@ -89,16 +91,19 @@ Partial Public Class frmMain
                     End If
                 Next
                 ' Items whose barcode is not in AcStkPicPath get a NULL picture path. If
-                ' AcStkPicPath holds one barcode twice, the subquery returns more than one value
-                ' and this update fails. It only runs when the export had rows.
-                ExecuteSQLStmt("Update AcStkAll Set picturepath = (Select PicturePath from AcStkPicPath Where AcStkPicPath.Barcode = AcStkall.barcode)")
+                ' AcStkPicPath holds one barcode twice, the first path found is taken. It only
+                ' runs when the export had rows.
+                ExecuteSQLStmt("Update AcStkAll Set picturepath = (Select Top 1 PicturePath from AcStkPicPath Where AcStkPicPath.Barcode = AcStkall.barcode)")
 
                 lstLog.Items.Add("Import Stock Item Completed..." & Now.ToLongTimeString)
                 Me.Refresh()
             End If
         Catch ex As Exception
             lstLog.Items.Add("Error Update Stock Item " & ex.Message.ToString)
-
+            Throw
+        Finally
+            If InFile IsNot Nothing Then InFile.Dispose()
+            If InStru IsNot Nothing Then InStru.Dispose()
         End Try
     End Sub
 
@@ -115,8 +120,8 @@ Partial Public Class frmMain
             dir.Create()
         End If
 
-        ' ImportStockData and ImportGroupData catch their own errors. A failure in either is only
-        ' logged, and the sequence goes on to the success message.
+        ' ImportStockData and ImportGroupData log their own errors and pass them on, so a failure
+        ' in either stops the sequence before the success message.
         Try
             TabControl1.SelectTab(0)
             ImportStockData()
@@ -145,6 +150,8 @@ Partial Public Class frmMain
     Private Sub ImportGroupData()
         Dim RowAffect As Integer
         Dim CommandLine() As String
+        Dim InFile As IO.StreamReader = Nothing
+        Dim InStru As IO.StreamReader = Nothing
         Try
             Dim RecCnt As Integer
             Dim StkTable As New DataTable
@@ -155,8 +162,8 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            Dim InFile As New IO.StreamReader(txtImportDir.Text & "\AcGroup.xml")
-            Dim InStru As New IO.StreamReader(txtImportDir.Text & "\AcGroupCol.xml")
+            InFile = New IO.StreamReader(txtImportDir.Text & "\AcGroup.xml")
+            InStru = New IO.StreamReader(txtImportDir.Text & "\AcGroupCol.xml")
             Dim StrLine As String
             Dim RowCount As Integer
             Dim IndCnt As Integer
@@ -201,7 +208,10 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
-
+            Throw
+        Finally
+            If InFile IsNot Nothing Then InFile.Dispose()
+            If InStru IsNot Nothing Then InStru.Dispose()
         End Try
     End Sub
 
