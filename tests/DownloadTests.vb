@@ -61,6 +61,9 @@ Public Class DownloadTests
             Put(s.Hq, "AcBrand", "Code", "NES", "Description", "Nestle")
             Put(s.Hq, "POSCustomer", "Code", "C001", "Name", "Tan Ah Kow", "Type", "C", "Active", "Y", "IsMember", "N", "CardGroup", "GOLD")
             Put(s.Hq, "POSCustomer", "Code", "M001", "Name", "Lim Mei", "Type", "M", "Active", "Y", "IsMember", "Y")
+            ' Cards of people with no marriage or birth date on record.
+            Put(s.Hq, "POSCustomer", "Code", "C002", "Name", "Single", "Type", "C", "Active", "Y", "IsMember", "N", "MarriageDate", DBNull.Value, "DOB", DBNull.Value)
+            Put(s.Hq, "POSCustomer", "Code", "M002", "Name", "Single member", "Type", "M", "Active", "Y", "IsMember", "Y", "MarriageDate", DBNull.Value, "DOB", DBNull.Value, "PriceCode", DBNull.Value)
             Put(s.Hq, "AcCardGroup", "Code", "GOLD", "Description", "Gold card")
             Put(s.Hq, "AcArea", "Code", "KL", "Description", "Kuala Lumpur")
             Put(s.Hq, "AcRace", "Code", "CH", "Description", "Chinese")
@@ -100,6 +103,8 @@ Public Class DownloadTests
             Assert.Equal("Nestle", Value(s.Pos, "Select Description From AcBrand Where Code = 'NES'"))
             Assert.Equal("Tan Ah Kow", Value(s.Pos, "Select Name From AcCard Where Code = 'C001'"))
             Assert.Equal("Y", Value(s.Pos, "Select IsMember From AcCard Where Code = 'M001'"))
+            Assert.Equal("Single", Value(s.Pos, "Select Name From AcCard Where Code = 'C002' And MarriageDate Is Null"))
+            Assert.Equal("Single member", Value(s.Pos, "Select Name From AcCard Where Code = 'M002' And DOB Is Null"))
             Assert.Equal("Y", Value(s.Pos, "Select IsCardGroupDisc From AcCard Where Code = 'C001'"))
             Assert.Equal(5D, CDec(Value(s.Pos, "Select Discount From AcDrataZoPromoCardGroup Where CardGroup = 'GOLD'")))
             Assert.Equal("New at counter", Value(s.Hq, "Select Name From AcCard Where Code = 'N001'"))
@@ -134,6 +139,9 @@ Public Class DownloadTests
             Put(s.Hq, "AcRace", "Code", "CH", "Description", "HQ race", "EditDate", before)
             Put(s.Hq, "AcArea", "Code", "KL", "Description", "HQ area", "EditDate", New Date(2022, 6, 1))
             Put(s.Hq, "AcArea", "Code", "PJ", "Description", "Petaling")
+            ' A changed brand the counter cannot take (no create date) leaves the local one in place.
+            Put(s.Pos, "AcBrand", "Code", "NES", "Description", "Nestle")
+            Put(s.Hq, "AcBrand", "Code", "NES", "Description", "Nestle SA", "CreateDate", DBNull.Value, "EditDate", Edited.AddDays(5))
 
             Dim form = Download(s.StartProgram(), False)
             Assert.Equal("Old A", Value(s.Pos, "Select Description From AcStkAll Where Code = 'A100'"))
@@ -141,6 +149,7 @@ Public Class DownloadTests
             Assert.Equal("Local only", Value(s.Pos, "Select Description From AcStkAll Where Code = 'LOC1'"))
             Assert.Equal("Old race", Value(s.Pos, "Select Description From AcRace Where Code = 'CH'"))
             Assert.Equal("HQ area", Value(s.Pos, "Select Description From AcArea Where Code = 'KL'"))
+            Assert.Equal("Nestle", Value(s.Pos, "Select Description From AcBrand Where Code = 'NES'"))
 
             ' Download All in the same session: the server's rows replace the local tables, and a
             ' code deleted on the server since the first run stays gone.

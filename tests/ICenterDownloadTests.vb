@@ -68,6 +68,8 @@ Public Class ICenterDownloadTests
             Put(s.Hq, "TCPOSCustomer", "Code", "C100", "Name", "Cust", "CreateDate", t, "EditDate", t, "DOB", t, "JoinDate", t, "ExpireDate", t, "MarriageDate", t,
                 "CustomerDiscount1", 0, "CustomerDiscount2", 0, "CustomerDiscount3", 0, "CustomerDiscount4", 0, "PointBal1", 0, "PointBal2", 0, "PointMethod", 0, "PriceCode", 1,
                 "CardGroup", "VIP", "Active", "Y")
+            ' A card with no marriage, birth or other date, discount or balance on record but its last edit.
+            Put(s.Hq, "TCPOSCustomer", "Code", "C101", "Name", "Single", "EditDate", t, "CardGroup", "VIP", "Active", "Y")
             Put(s.Hq, "TCAcCardCounter", "CardID", "GONE", "Counter", "01", "Active", "N")
             Put(s.Pos, "AcCard", "Code", "GONE", "Name", "Gone", "IsNew", "N", "IsSync", "Y")
             Put(s.Pos, "AcCard", "Code", "NEW1", "Name", "New", "IsNew", "Y", "IsSync", "N")
@@ -89,7 +91,7 @@ Public Class ICenterDownloadTests
             Assert.Equal("S1", Values(s.Pos, "Select Code From AcStkAll"))
             Assert.Equal("B1X", Values(s.Pos, "Select Barcode From AcStkMultiBarcode"))
             Assert.Equal("MG1", Values(s.Pos, "Select NextModifierGroup From AcStkAll"))
-            Assert.Equal("C100|NEW1", Values(s.Pos, "Select Code From AcCard Order By Code"))
+            Assert.Equal("C100|C101|NEW1", Values(s.Pos, "Select Code From AcCard Order By Code"))
             Assert.Equal("Y", Values(s.Pos, "Select IsSync From AcCard Where Code = 'NEW1'"))
             Assert.Equal("NEW1", Values(s.Hq, "Select Code From ICenterAcCard"))
             Assert.Equal("VIP", Values(s.Pos, "Select Code From AcCardGroup"))
@@ -121,6 +123,8 @@ Public Class ICenterDownloadTests
             promo("TCAcDrataZoPromoMixNMatch", "S2", True, "N", {"MixID", "MX2", "MIxQty", 2, "Discount", 1, "DocumentType", "MIXNMATCH", "Active", "Y"})
             promo("TCAcDrataZoPromoDiscountQty", "S1", True, "Y", {"BuyFixedQty", 3, "FixedQtyDiscount", 1.5D, "DocumentType", "QTYDISC", "QtyDiscType", 4})
             promo("TCAcDrataZoPromoDiscountQty", "S2", False, "Y", {"BuyFixedQty", 4, "FixedQtyDiscount", 2, "DocumentType", "QTYDISC", "QtyDiscType", 4})
+            promo("TCAcDrataZoStockPromo", "S1", True, "Y", {"PromoPrice", 4.5D, "DocumentType", "STKPROMO", "Active", "Y"})
+            promo("TCAcDrataZoStockPromo", "S2", True, "N", {"PromoPrice", 1, "DocumentType", "STKPROMO", "Active", "Y"})
             For Each g As Object() In {New Object() {"VIP", t, "Y"}, New Object() {"STD", t, "N"}, New Object() {"GOLD", t.AddDays(-1), "Y"}}
                 Put(s.Hq, "TCAcDrataZoPromoCardGroup", "CardGroup", g(0), "DiscountType", "P", "DiscountTypeDesc", "Percent", "Discount", 7.5D, "DateStart", t.AddDays(-3),
                     "DateEnd", g(1), "TimeStart", t, "TimeEnd", t.AddHours(23), "Counter", "01", "DocumentType", "CARDGROUP", "Confirmation", g(2), "Active", "Y")
@@ -136,6 +140,7 @@ Public Class ICenterDownloadTests
             Assert.Equal("MX1|N", Values(s.Pos, "Select MixID From AcStkAll Order By Code"))
             Assert.Equal("3|0", Values(s.Pos, "Select DiscQty From AcStkAll Order By Code"))
             Assert.Equal("1.5", Values(s.Pos, "Select Discount From AcStkAll Where Code = 'S1'"))
+            Assert.Equal("4.5|0", Values(s.Pos, "Select PromoPrice From AcStkAll Order By Code"))
             Assert.Equal("VIP", Values(s.Pos, "Select CardGroup From AcDrataZoPromoCardGroup"))
             Assert.Equal("7.5", Values(s.Pos, "Select Discount From AcDrataZoPromoCardGroup"))
             Assert.Equal("Percent", Values(s.Pos, "Select DiscountTypeDesc From AcDrataZoPromoCardGroup"))

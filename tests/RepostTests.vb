@@ -77,5 +77,14 @@ Public Class RepostTests
             Assert.Equal("YN", Local(s, "CS-2"))
             Assert.Equal("", OnServer(s, "CS-2"))
         End Using
+        ' The database asks for the tenth release of 2014, newer than this client's 2014.2.
+        Using s As New Site()
+            Site.Execute(s.Pos, "Update SysParam Set ClientSocketCompatibleVersion = @p0", "2014.10 Build 0001")
+            Sale(s, "CS-2", Today, "Y", False)
+
+            Repost(s, Today)
+
+            Assert.Equal("", OnServer(s, "CS-2"))
+        End Using
     End Sub
 End Class

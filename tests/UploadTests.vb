@@ -88,6 +88,7 @@ Public Class UploadTests
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcDeposit Where DocumentNo = 'DP001'"))
             Assert.Equal(1, Count(s.Hq, "Select * From AcCSTempMUpload Where DocumentNo = 'HS001' And MatchDocument = 'DP001' And IsDeposit = 'Y'"))
             Assert.Equal(1, Count(s.Hq, "Select * From AcCSTempDUpload Where DocumentNo = 'HS001'"))
+            Assert.Equal("M", Value(s.Hq, "Select Operator From AcCSTempDUpload Where DocumentNo = 'HS001'"))
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcCSMVoidDeposit Where DocumentNo = 'VD001'"))
             Assert.Equal("Y", Value(s.Hq, "Select IsVoid From AcCSTempMUpload Where DocumentNo = 'VD001'"))
 
@@ -119,11 +120,14 @@ Public Class UploadTests
             Site.Execute(s.Pos, "Insert Into AcVoucherTrx (Terminal, ReceiptNo, ReceiptDocDate, VoucherNo, DocumentNo, CreateDate, IsSync) " & _
                          "Values ('T1', 'CS010', @p0, 'V-77', 'CS010', @p0, 'N')", Day)
             Site.Execute(s.Pos, "Insert Into AcAuditTrack (Terminal, DocumentDate, DocumentNo, ItemNo, Barcode, ModifyType, EditBy, EditDate, IsSync) " & _
-                         "Values ('T1', @p0, 'CS010', 1, 'B100', 'PRICE', 'S01', @p0, 'N')", Day)
+                         "Values ('T1', @p0, 'CS010', 1, 'B100', 'PRICE', 'S01', @p0, 'N'), ('T1', @p0, 'CS011', 1, 'B100', 'QTY', 'S01', NULL, 'N')", Day)
             Site.Execute(s.Pos, "Insert Into AcAuditTrailM (DocumentType, DocumentNo, DocumentDate, DocumentTime, Terminal, AuditDate, UserCode, IsSync) " & _
                          "Values ('CS', 'AT1', @p0, @p0, 'T1', @p0, 'S01', 'N')", Day)
+            ' The server already holds line 1 of AT0, so sending it again fails.
+            Site.Execute(s.Hq, "Create Unique Index UxAuditLine On AcAuditTrailD (DocumentNo, ItemNo)")
+            Site.Execute(s.Hq, "Insert Into AcAuditTrailD (DocumentNo, ItemNo) Values ('AT0', 1)")
             Site.Execute(s.Pos, "Insert Into AcAuditTrailD (DocumentNo, ItemNo, StockID, Qty, Barcode, DeleteType, CreateDate, UserCode, IsSync) " & _
-                         "Values ('AT1', 1, 'STK1', 2, 'B100', 'VOID', @p0, 'S01', 'N')", Day)
+                         "Values ('AT0', 1, 'STK1', 1, 'B100', 'VOID', @p0, 'S01', 'N'), ('AT1', 1, 'STK1', 2, 'B100', 'VOID', @p0, 'S01', 'N')", Day)
 
             Upload(s, True)
 
@@ -137,10 +141,12 @@ Public Class UploadTests
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcVoucherTrx Where VoucherNo = 'V-77'"))
             Assert.Equal("PRICE", Value(s.Hq, "Select ModifyType From AcAuditTrack Where DocumentNo = 'CS010' And ItemNo = 1"))
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcAuditTrack Where DocumentNo = 'CS010'"))
+            Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcAuditTrack Where DocumentNo = 'CS011'"))
             Assert.Equal("S01", Value(s.Hq, "Select UserCode From AcAuditTrailM Where DocumentNo = 'AT1'"))
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcAuditTrailM Where DocumentNo = 'AT1'"))
             Assert.Equal("VOID", Value(s.Hq, "Select DeleteType From AcAuditTrailD Where DocumentNo = 'AT1' And ItemNo = 1"))
             Assert.Equal("Y", Value(s.Pos, "Select IsSync From AcAuditTrailD Where DocumentNo = 'AT1'"))
+            Assert.Equal("N", Value(s.Pos, "Select IsSync From AcAuditTrailD Where DocumentNo = 'AT0'"))
         End Using
     End Sub
 
