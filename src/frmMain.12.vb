@@ -202,10 +202,10 @@ Partial Public Class frmMain
 
             Next
 
-            Dim qty2 As SqlDataAdapter = New SqlDataAdapter("select * from AcModifierGroup", sConnStr)
+            Dim daModifierGroup As SqlDataAdapter = New SqlDataAdapter("select * from AcModifierGroup", sConnStr)
             Dim dt6 As DataTable = New DataTable
-            qty2.Fill(dt6)
-            qty2.Dispose()
+            daModifierGroup.Fill(dt6)
+            daModifierGroup.Dispose()
 
             ExecServerSQLCommand("Truncate Table AcPosModifierGroup")
             Dim drQ6 As DataRow
@@ -217,10 +217,10 @@ Partial Public Class frmMain
                 End Try
             Next
 
-            Dim qty3 As SqlDataAdapter = New SqlDataAdapter("select * from AcModifier", sConnStr)
+            Dim daModifier As SqlDataAdapter = New SqlDataAdapter("select * from AcModifier", sConnStr)
             Dim dt7 As DataTable = New DataTable
-            qty3.Fill(dt7)
-            qty3.Dispose()
+            daModifier.Fill(dt7)
+            daModifier.Dispose()
 
             ExecServerSQLCommand("Truncate Table AcPosModifier")
 

@@ -18,7 +18,7 @@ Partial Public Class frmMain
         Dim cnt As Integer
         Dim idx As Integer
 
-        Dim xfilename As String
+        Dim sSQL As String
 
         Dim SR As IO.StreamReader = Nothing
         Dim SRCol As IO.StreamReader = Nothing
@@ -35,14 +35,14 @@ Partial Public Class frmMain
         Dim drModifier As DataRow
 
         Try
-            xfilename = ""
+            sSQL = ""
             dtRead = New DataTable
             dtPos = New DataTable
-            xfilename = ""
+            sSQL = ""
             i = 0
 
 
-            xfilename = ""
+            sSQL = ""
             i = 0
 
             '************************* Update Acsm **********************')
@@ -127,7 +127,7 @@ Partial Public Class frmMain
                 ' With several rows in the file, the last one wins.
                 For Each drRead In dtRead.Rows
 
-                    xfilename = " Update AcDefacc Set PwpGrp1 = " & stQuotedStr(drRead("PWpGrp1").ToString) & "," & _
+                    sSQL = " Update AcDefacc Set PwpGrp1 = " & stQuotedStr(drRead("PWpGrp1").ToString) & "," & _
                                 "PwpGrp2 = " & stQuotedStr(drRead("PwpGrp2").ToString) & "," & _
                                 "PwpGrp3 =" & stQuotedStr(drRead("PWpGrp3").ToString) & " ," & _
                                 "PointAmount = " & Val(drRead("PointAmount").ToString).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & _
@@ -145,7 +145,7 @@ Partial Public Class frmMain
                                 "Card5 = " & stQuotedStr(drRead("Card5Desc").ToString)
                     ' Text values go through stQuotedStr because this statement is built as a
                     ' string, not with parameters.
-                    ExecuteSQLStmt(xfilename)
+                    ExecuteSQLStmt(sSQL)
                 Next
 
                 lstLog.Items.Add("Update Default Setting Completed..." & Now.ToLongTimeString)
@@ -184,11 +184,11 @@ Partial Public Class frmMain
                     ' only the rows inserted so far.
                     ExecuteSQLStmt("Truncate Table AcPosMenu")
                     For Each drMenu In dtPos.Rows
-                        xfilename = " Insert Into AcPosMenu(code, Description)"
-                        xfilename = xfilename & " VALUES(@code, @Description)"
+                        sSQL = " Insert Into AcPosMenu(code, Description)"
+                        sSQL = sSQL & " VALUES(@code, @Description)"
                         ' A new command is built for every row. Its parameters carry the values,
                         ' so quotes in the file need no escaping.
-                        objCommand = New SqlCommand(xfilename, Conn)
+                        objCommand = New SqlCommand(sSQL, Conn)
 
                         'add command parameters
                         objCommand.Parameters.Add(New SqlParameter("@code", SqlDbType.VarChar, 50))
@@ -203,7 +203,7 @@ Partial Public Class frmMain
                         Conn.Open()
                         objCommand.ExecuteNonQuery()
                         Conn.Close()
-                        xfilename = ""
+                        sSQL = ""
 
                     Next
 
@@ -238,9 +238,9 @@ Partial Public Class frmMain
                     ExecuteSQLStmt("Truncate Table AcPosCatMenu")
 
                     For Each drMenuCat In dtPos.Rows
-                        xfilename = " Insert Into AcPosCatMenu(Menu,Page,Position,Category)"
-                        xfilename = xfilename & " VALUES(@Menu,@Page,@Position,@Category)"
-                        objCommand = New SqlCommand(xfilename, Conn)
+                        sSQL = " Insert Into AcPosCatMenu(Menu,Page,Position,Category)"
+                        sSQL = sSQL & " VALUES(@Menu,@Page,@Position,@Category)"
+                        objCommand = New SqlCommand(sSQL, Conn)
 
                         'add command parameters
                         objCommand.Parameters.Add(New SqlParameter("@Menu", SqlDbType.VarChar, 30))
@@ -263,7 +263,7 @@ Partial Public Class frmMain
                         Conn.Open()
                         objCommand.ExecuteNonQuery()
                         Conn.Close()
-                        xfilename = ""
+                        sSQL = ""
                     Next
 
                     lstLog.Items.Add("Update POS Category Menu Completed..." & Now.ToLongTimeString)
@@ -295,9 +295,9 @@ Partial Public Class frmMain
                     ExecuteSQLStmt("Truncate Table AcPosItemMenu")
 
                     For Each drMenuItem In dtPos.Rows
-                        xfilename = " Insert Into AcPosItemMenu(Barcode,Menu,Category,Page,Position)"
-                        xfilename = xfilename & " VALUES(@Barcode,@Menu,@Category,@Page,@Position)"
-                        objCommand = New SqlCommand(xfilename, Conn)
+                        sSQL = " Insert Into AcPosItemMenu(Barcode,Menu,Category,Page,Position)"
+                        sSQL = sSQL & " VALUES(@Barcode,@Menu,@Category,@Page,@Position)"
+                        objCommand = New SqlCommand(sSQL, Conn)
 
                         'add command parameters
                         objCommand.Parameters.Add(New SqlParameter("@Barcode", SqlDbType.VarChar, 20))
@@ -318,7 +318,7 @@ Partial Public Class frmMain
                         Conn.Open()
                         objCommand.ExecuteNonQuery()
                         Conn.Close()
-                        xfilename = ""
+                        sSQL = ""
                     Next
 
                     lstLog.Items.Add("Update POS Item Menu Completed..." & Now.ToLongTimeString)
@@ -354,11 +354,11 @@ Partial Public Class frmMain
                     ExecuteSQLStmt("Truncate Table AcModifierGroup")
 
                     For Each drModifierGroup In dtPos.Rows
-                        xfilename = " Insert Into AcModifierGroup(Code)"
+                        sSQL = " Insert Into AcModifierGroup(Code)"
                         ' The closing parenthesis separates the column list from Values, so no
                         ' space is needed.
-                        xfilename = xfilename & "Values (@Code)"
-                        objCommand = New SqlCommand(xfilename, Conn)
+                        sSQL = sSQL & "Values (@Code)"
+                        objCommand = New SqlCommand(sSQL, Conn)
 
                         'add command parameters
                         objCommand.Parameters.Add(New SqlParameter("@Code", SqlDbType.VarChar, 20))
@@ -367,7 +367,7 @@ Partial Public Class frmMain
                         Conn.Open()
                         objCommand.ExecuteNonQuery()
                         Conn.Close()
-                        xfilename = ""
+                        sSQL = ""
                     Next
 
                     lstLog.Items.Add("Update Modifier Group Item Completed..." & Now.ToLongTimeString)
@@ -401,9 +401,9 @@ Partial Public Class frmMain
                     ExecuteSQLStmt("Truncate Table AcModifier")
 
                     For Each drModifier In dtPos.Rows
-                        xfilename = "Insert Into AcModifier(ModifierGroup,Modifier)"
-                        xfilename = xfilename & " VALUES(@ModifierGroup,@Modifier)"
-                        objCommand = New SqlCommand(xfilename, Conn)
+                        sSQL = "Insert Into AcModifier(ModifierGroup,Modifier)"
+                        sSQL = sSQL & " VALUES(@ModifierGroup,@Modifier)"
+                        objCommand = New SqlCommand(sSQL, Conn)
 
                         'add command parameters
                         objCommand.Parameters.Add(New SqlParameter("@ModifierGroup", SqlDbType.VarChar, 50))
@@ -415,7 +415,7 @@ Partial Public Class frmMain
                         Conn.Open()
                         objCommand.ExecuteNonQuery()
                         Conn.Close()
-                        xfilename = ""
+                        sSQL = ""
                     Next
 
                     lstLog.Items.Add("Update Modifier Group Item Completed..." & Now.ToLongTimeString)

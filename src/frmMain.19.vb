@@ -20,7 +20,7 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 
-#Region "Decalration"
+#Region "Declaration"
 
 
 #End Region

@@ -103,14 +103,14 @@ Partial Public Class frmMain
                 ' rows are only reported. They are not changed, and the download goes ahead.
                 vSqlBadEditDate = "Select Code,Barcode,EditDate From AcStkAll WITH(NOLOCK) Where EditDate > (Select GetDate())"
 
-                Dim vSdapterBadEditDate As SqlDataAdapter = Nothing
+                Dim vAdapterBadEditDate As SqlDataAdapter = Nothing
                 Dim vDtsBadEditDate As DataSet
                 Dim i As Integer
 
                 vDtsBadEditDate = New DataSet
                 Try
-                    vSdapterBadEditDate = New SqlDataAdapter(vSqlBadEditDate, sConnStr)
-                    vSdapterBadEditDate.Fill(vDtsBadEditDate, "tbEditDate")
+                    vAdapterBadEditDate = New SqlDataAdapter(vSqlBadEditDate, sConnStr)
+                    vAdapterBadEditDate.Fill(vDtsBadEditDate, "tbEditDate")
 
                     If vDtsBadEditDate.Tables("tbEditDate").Rows.Count > 0 Then
                         For i = 0 To vDtsBadEditDate.Tables("tbEditDate").Rows.Count - 1
@@ -130,7 +130,7 @@ Partial Public Class frmMain
                     Me.txtErrorDetail.Text = vSqlBadEditDate
                 End Try
 
-                vSdapterBadEditDate.Dispose()
+                vAdapterBadEditDate.Dispose()
                 vDtsBadEditDate.Dispose()
 
                 Try

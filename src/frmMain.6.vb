@@ -13,7 +13,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub UpdateCardData()
         Dim sSQL As String
-        Dim sMemberPointSQL As String = ""
+        Dim sDeleteCardSQL As String = ""
         Dim d As Integer
         Dim i As Integer
         Dim mySQLCmd As SqlCommand
@@ -24,7 +24,7 @@ Partial Public Class frmMain
         Dim bExprDelete As WhereExpression
         Try
             sSQL = ""
-            sMemberPointSQL = ""
+            sDeleteCardSQL = ""
             ' Groups as ((Type <> 'S' AND Active = 'Y') AND IsMember = 'N') OR Code = 'CASH'. The
             ' CASH card is fetched whatever its Type, Active or IsMember values.
             bExpr = New BinaryExpression(New BinaryExpression(New BinaryExpression(New BinaryExpression(New FieldExpression("Type"), New ConstantExpression("S", DataType.String), BinaryOperator.NotEqual), New BinaryExpression(New FieldExpression("Active"), New ConstantExpression("Y", DataType.String), BinaryOperator.Equal), BinaryOperator.And), New BinaryExpression(New FieldExpression("IsMember"), New ConstantExpression("N", DataType.String), BinaryOperator.Equal), BinaryOperator.And), New BinaryExpression(New FieldExpression("Code"), New ConstantExpression("CASH", DataType.String), BinaryOperator.Equal), BinaryOperator.Or)
@@ -59,12 +59,12 @@ Partial Public Class frmMain
                         ' In incremental mode, any local copy of the card is deleted before the
                         ' insert, so a changed card replaces the old row. After a truncate no
                         ' delete is needed.
-                        sMemberPointSQL = "Delete From Accard Where code = " & stQuotedStr(CardRow("Code").ToString)
+                        sDeleteCardSQL = "Delete From Accard Where code = " & stQuotedStr(CardRow("Code").ToString)
                     End If
 
-                    If sMemberPointSQL <> "" Then
-                        Me.ExecuteSQLStmt(sMemberPointSQL)
-                        sMemberPointSQL = ""
+                    If sDeleteCardSQL <> "" Then
+                        Me.ExecuteSQLStmt(sDeleteCardSQL)
+                        sDeleteCardSQL = ""
                     End If
 
                     ' sSQL is cleared at the end of each pass, so each command holds exactly one

@@ -11,7 +11,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ImportStockData()
         Dim RowAffect As Integer
-        Dim CommandLine() As String
+        Dim ColumnNames() As String
         Dim InFile As IO.StreamReader = Nothing
         Dim InStru As IO.StreamReader = Nothing
         Try
@@ -38,11 +38,11 @@ Partial Public Class frmMain
             StrLine = InStru.ReadLine().ToString
             'dataset defintion
             StkTable.TableName = "AcStkAll"
-            CommandLine = StrLine.Split("|")
-            For IndCnt = 0 To CommandLine.GetUpperBound(0)
+            ColumnNames = StrLine.Split("|")
+            For IndCnt = 0 To ColumnNames.GetUpperBound(0)
                 ' Columns added by name only are String columns, so every value read here is text
                 ' and is converted by CDec and CDate at insert time.
-                StkTable.Columns.Add(CommandLine(IndCnt))
+                StkTable.Columns.Add(ColumnNames(IndCnt))
             Next
             ' ReadXml loads only elements that match the TableName set above.
             StkTable.ReadXml(InFile)
@@ -149,12 +149,12 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ImportGroupData()
         Dim RowAffect As Integer
-        Dim CommandLine() As String
+        Dim ColumnNames() As String
         Dim InFile As IO.StreamReader = Nothing
         Dim InStru As IO.StreamReader = Nothing
         Try
             Dim RecCnt As Integer
-            Dim StkTable As New DataTable
+            Dim GroupTable As New DataTable
             RecCnt = 0
             If IsFileExist(txtImportDir.Text & "\AcGroup.xml") And IsFileExist(txtImportDir.Text & "\AcGroupCol.xml") Then
             Else
@@ -172,12 +172,12 @@ Partial Public Class frmMain
 
             StrLine = InStru.ReadLine().ToString
             'dataset defintion
-            StkTable.TableName = "AcGroup"
-            CommandLine = StrLine.Split("|")
-            For IndCnt = 0 To CommandLine.GetUpperBound(0)
-                StkTable.Columns.Add(CommandLine(IndCnt))
+            GroupTable.TableName = "AcGroup"
+            ColumnNames = StrLine.Split("|")
+            For IndCnt = 0 To ColumnNames.GetUpperBound(0)
+                GroupTable.Columns.Add(ColumnNames(IndCnt))
             Next
-            StkTable.ReadXml(InFile)
+            GroupTable.ReadXml(InFile)
             InFile.Close()
             InStru.Close()
 
@@ -185,14 +185,14 @@ Partial Public Class frmMain
             Me.Refresh()
             ExecuteSQLStmt("Truncate Table AcGroup")
 
-            RowCount = StkTable.Rows.Count
+            RowCount = GroupTable.Rows.Count
             lstLog.Items.Add("Total Item to be update :" & RowCount.ToString)
             lstLog.Items.Add("Updating Stock Group Record..." & Now.ToLongTimeString)
             Me.Refresh()
             If RowCount > 0 Then
 
                 AcGroupTableAdapter.Connection = conn
-                For Each RowFields In StkTable.Rows
+                For Each RowFields In GroupTable.Rows
 
                     RecCnt = RecCnt + 1
 
