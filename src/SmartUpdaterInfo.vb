@@ -84,7 +84,7 @@ Public Class SmartUpdaterInfo
     Public Shared Sub KillSmartUpdater()
         Dim P() As Process
         P = Process.GetProcessesByName("SmartUpdater")
-        Dim xProcess As New Process
+        Dim xProcess As Process
         For Each xProcess In P
             xProcess.Kill()
             xProcess.WaitForExit()

@@ -166,7 +166,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Errors are only logged. Callers go on with whatever values the fields already hold.
-            lstLog.Items.Add("Error Getting Default Value " & ex.Message.ToString)
+            lstLog.Items.Add("Error Getting Default Value " & ex.Message)
         End Try
     End Sub
 

@@ -27,7 +27,6 @@ Partial Public Class frmMain
         sSql = SelectAcCSM & " Where Status = " & stQuotedStr("C") & " and isSync = " & stQuotedStr("N") & " Order By DocumentDate"
 
         adapt = New SqlDataAdapter(sSql, sConnStr)
-        adapt = New SqlDataAdapter(sSql, sConnStr)
 
         dt = New DataTable
         ' Created once and reused for every sale. See the Clear inside the loop.

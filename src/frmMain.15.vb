@@ -32,7 +32,6 @@ Partial Public Class frmMain
                     " Order By DocumentDate"
 
         myDa = New SqlDataAdapter(sqlStr, sConnStr)
-        myDa = New SqlDataAdapter(sqlStr, sConnStr)
 
         myDt = New DataTable
         ' The local query runs outside any Try, so a failure here leaves this method before
@@ -272,7 +271,6 @@ Partial Public Class frmMain
 
 
         cDa = New SqlDataAdapter(sSQLStmt, sConnStr)
-        cDa = New SqlDataAdapter(sSQLStmt, sConnStr)
 
         myDt = New DataTable
         myDt2 = New DataTable
@@ -287,7 +285,6 @@ Partial Public Class frmMain
             Try
 
 
-                sDaTemp = New SqlDataAdapter
 
                 If myRow("IsVoid").ToString = "Y" Then
                     sDaTemp = New SqlDataAdapter(sTempTableStmt1, sConnStr)
@@ -503,7 +500,6 @@ Partial Public Class frmMain
         ' the server row exists before it is updated. UploadDeposit has to run before this in the
         ' same pass, or the void waits for the next run.
         sSQLStmt = "Select VD.* From AcCsMVoidDeposit VD Inner Join AcDeposit CD On VD.MatchDocument=CD.DocumentNo Where VD.IsSync ='N' And CD.IsSync='Y' And CD.IsVoid='Y' "
-        cDa = New SqlDataAdapter(sSQLStmt, sConnStr)
         cDa = New SqlDataAdapter(sSQLStmt, sConnStr)
         myDt = New DataTable
         Dim myDt2 As DataTable

@@ -431,7 +431,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             ' There is no transaction, so changes made before the error remain.
-            lstLog.Items.Add("Error Update Misc Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Misc Data " & ex.Message)
             If SR IsNot Nothing Then SR.Close()
             If SRCol IsNot Nothing Then SRCol.Close()
             If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -530,7 +530,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Unlike ImportMiscData, this method has no completion line after the Try, so an error
             ' is the last message logged.
-            lstLog.Items.Add("Error Update Category Data " & ex.Message.ToString())
+            lstLog.Items.Add("Error Update Category Data " & ex.Message)
             If SR IsNot Nothing Then SR.Close()
             If SRCol IsNot Nothing Then SRCol.Close()
         End Try

@@ -132,7 +132,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card File " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -204,7 +204,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Stock Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -273,7 +273,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Purchase With Purchase Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Purchase With Purchase Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -343,7 +343,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Mix and Match Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Mix and Match Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -412,7 +412,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Buy 1 Free 1 Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Buy 1 Free 1 Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -482,7 +482,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Discount Quantity Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Discount Quantity Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()
@@ -583,7 +583,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Card Group Promotion Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card Group Promotion Data " & ex.Message)
         Finally
             If srData1 IsNot Nothing Then srData1.Close()
             If srCol IsNot Nothing Then srCol.Close()

@@ -104,7 +104,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Errors are only logged. The caller is not told that the update stopped.
-            lstLog.Items.Add("Error Update Mix and Match Discount " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Mix and Match Discount " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -200,7 +200,7 @@ Partial Public Class frmMain
 
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Buy One Free One Discount " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Buy One Free One Discount " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -288,7 +288,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Discount Quantity " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Discount Quantity " & ex.Message)
         End Try
 
     End Sub

@@ -85,7 +85,7 @@ Partial Public Class frmMain
             POSTCC.TCAcDrataZoStockPromo.Clear()
             remoteDataAdapter.Fill(POSTCC, New String() {"TCAcDrataZoStockPromo"}, New WhereExpression() {tExpression1})
 
-            Dim iItemCount As Integer = CInt(POSTCC.Tables("TCAcDrataZoStockPromo").Rows.Count)
+            Dim iItemCount As Integer = POSTCC.Tables("TCAcDrataZoStockPromo").Rows.Count
 
             lstLog.Items.Add("Total Item downloaded and to be update :" & iItemCount.ToString)
 
@@ -114,7 +114,7 @@ Partial Public Class frmMain
 
             lstLog.Items.Add("Update Stock Promotion Completed..." + Now.ToLongTimeString)
         Catch ex As Exception
-            lstLog.Items.Add("Error Stock Promotion Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error Stock Promotion Download" & ex.Message)
         End Try
     End Sub
 
@@ -151,7 +151,7 @@ Partial Public Class frmMain
             POSTCC.TCPosSysModuleUser.Clear()
             remoteDataAdapter.Fill(POSTCC, New String() {"TCPosSysmoduleUser"}, New WhereExpression() {tExpression1})
 
-            Dim iItemCount As Integer = CInt(POSTCC.Tables("TCPosSysmoduleUser").Rows.Count)
+            Dim iItemCount As Integer = POSTCC.Tables("TCPosSysmoduleUser").Rows.Count
 
             lstLog.Items.Add("Total Item downloaded and to be update :" & iItemCount.ToString)
 
@@ -191,7 +191,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update User Access Right Completed..." + Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update User Access Right Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update User Access Right Data " & ex.Message)
         End Try
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class frmMain
             POSTCC.TCAcDrataZoPromoFreeDiffItem.Clear()
             remoteDataAdapter.Fill(POSTCC, New String() {"TCAcDrataZoPromoFreeDiffItem"}, New WhereExpression() {tExpression1})
 
-            Dim iItemCount As Integer = CInt(POSTCC.Tables("TCAcDrataZoPromoFreeDiffItem").Rows.Count)
+            Dim iItemCount As Integer = POSTCC.Tables("TCAcDrataZoPromoFreeDiffItem").Rows.Count
 
             lstLog.Items.Add("Total Item downloaded and to be update :" & iItemCount.ToString)
 
@@ -323,7 +323,7 @@ Partial Public Class frmMain
 
             lstLog.Items.Add("Update Free Item Promotion Completed..." + Now.ToLongTimeString)
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Free Item Promotion " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Free Item Promotion " & ex.Message)
         End Try
     End Sub
 

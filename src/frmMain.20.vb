@@ -113,7 +113,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update Range Discount Promotion Completed..." & Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Range Discount Promotion " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Range Discount Promotion " & ex.Message)
         End Try
 
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Getting Smart-iCenter Update Item Value." & ex.Message.ToString)
+            lstLog.Items.Add("Error Getting Smart-iCenter Update Item Value." & ex.Message)
         End Try
 
     End Sub
@@ -191,7 +191,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set TerminalMenu=" & stSqlDateTime(dICenterTerminalMenu))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Menu Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Menu Download" & ex.Message)
         End Try
 
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set POSMenu=" & stSqlDateTime(dICenterPosMenu))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Menu Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Menu Download" & ex.Message)
         End Try
 
     End Sub
@@ -280,7 +280,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set POSCatPosition=" & stSqlDateTime(dICenterPosCatPosition))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Menu Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Menu Download" & ex.Message)
         End Try
 
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set POSItemPosition=" & stSqlDateTime(dICenterPosItemPosition))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Item Position Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Item Position Download" & ex.Message)
         End Try
 
     End Sub

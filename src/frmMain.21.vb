@@ -119,7 +119,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Checking Confirmation Sales." & ex.Message.ToString)
+            lstLog.Items.Add("Error Checking Confirmation Sales." & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -203,7 +203,7 @@ Partial Public Class frmMain
 
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Multi Barcode Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Multi Barcode Data " & ex.Message)
         End Try
     End Sub
 

@@ -266,7 +266,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card File " & ex.Message)
         End Try
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Checking Confirmation Sales Completed..." & Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Checking Confirmation Sales." & ex.Message.ToString)
+            lstLog.Items.Add("Error Checking Confirmation Sales." & ex.Message)
         End Try
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class frmMain
                 Next
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Get Permission From Smart-iCenter." & ex.Message.ToString)
+            lstLog.Items.Add("Error Get Permission From Smart-iCenter." & ex.Message)
         End Try
     End Sub
 

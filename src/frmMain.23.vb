@@ -92,7 +92,7 @@ Partial Public Class frmMain
             ' exception, so a failed run leaves the stored ModifierMenu date unchanged.
             ExecuteSQLStmt("Update SysItemUpdateDate Set ModifierMenu=" & stSqlDateTime(dICenterModifierMenu))
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Modifier Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Modifier Download" & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -147,7 +147,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set ItemModifier=" & stSqlDateTime(dICenterItemModifier))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error POS Modifier Item Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error POS Modifier Item Download" & ex.Message)
         End Try
     End Sub
 
@@ -233,7 +233,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Card Group Discount Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card Group Discount Data " & ex.Message)
         End Try
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public Class frmMain
             ExecuteSQLStmt("Update SysItemUpdateDate Set VoucherMaintenance=" & stSqlDateTime(dICenterVoucherDate))
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Voucher Download" & ex.Message.ToString)
+            lstLog.Items.Add("Error Voucher Download" & ex.Message)
         End Try
     End Sub
 
@@ -354,7 +354,6 @@ Partial Public Class frmMain
         ' IsSync NULL counts as not yet synced. Ordering by ReceiptDocDate sends uploads in
         ' receipt order.
         SQLstring = "Select * From AcVoucherTrx Where IsNull(IsSync,'N')='N' Order By ReceiptDocDate"
-        da = New SqlDataAdapter(SQLstring, sConnStr)
         da = New SqlDataAdapter(SQLstring, sConnStr)
         dt = New DataTable
         ' This query is outside any Try, so a local read error reaches the caller.

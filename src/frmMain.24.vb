@@ -24,7 +24,6 @@ Partial Public Class frmMain
         ' IsNull makes rows with a null IsSync count as unsynced, the same as 'N'.
         sSQLStr = "Select * From AcAuditTrack Where IsNull(IsSync,'N')='N'"
         sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
-        sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
 
         dtUpdate = New DataTable
         ' Fill opens and closes the connection itself, and the whole unsynced set is loaded before
@@ -117,7 +116,6 @@ Partial Public Class frmMain
 
         sSQLStr = "Select * From AcAuditTrailM Where IsNull(IsSync,'N')='N'"
         sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
-        sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
 
         dtUpdate = New DataTable
         ' Loaded in full before the loop; the adapter is disposed once filled.
@@ -174,7 +172,6 @@ Partial Public Class frmMain
         Dim drUpdate As DataRow
 
         sSQLStr = "Select * From AcAuditTrailD Where IsNull(IsSync,'N')='N'"
-        sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
         sdaUpdate = New SqlClient.SqlDataAdapter(sSQLStr, sConnStr)
 
         dtUpdate = New DataTable

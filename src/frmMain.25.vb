@@ -340,7 +340,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Only the message is logged. The log does not show which table or row failed, but the
             ' last "Download ..." line before it shows which table was in progress.
-            lstLog.Items.Add("Error Update Card File Related Table Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card File Related Table Data " & ex.Message)
             conn.Close()
         End Try
     End Sub

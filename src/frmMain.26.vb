@@ -94,7 +94,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' One failing row, such as a DBNull date in CDate, ends the whole loop. Rows written
             ' before it stay in the local table.
-            lstLog.Items.Add("Error Update Card Group Table Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card Group Table Data " & ex.Message)
         End Try
     End Sub
 #End Region
@@ -305,7 +305,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             ' Rows already applied before a failure stay in AcGstTax.
-            lstLog.Items.Add("Error Update AcGstTax Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update AcGstTax Data " & ex.Message)
         End Try
     End Sub
 #End Region

@@ -91,7 +91,7 @@ Partial Public Class frmMain
 
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Purchase With Purchase Promotion " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Purchase With Purchase Promotion " & ex.Message)
         End Try
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Card Group Discount Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card Group Discount Data " & ex.Message)
         End Try
     End Sub
 

@@ -27,7 +27,7 @@ Partial Public Class frmMain
             lstLog.Items.Add("Export Transaction Completed..." & Now.ToLongTimeString)
             MsgBox("Successful Export Data...", MsgBoxStyle.OkOnly, "Export")
         Catch ex As Exception
-            lstLog.Items.Add(ex.Message.ToString)
+            lstLog.Items.Add(ex.Message)
             MsgBox("Error During Export Data...", MsgBoxStyle.OkOnly, "Error Exporting...")
         End Try
     End Sub

@@ -21,7 +21,7 @@ Partial Public Class frmMain
       Catch exSql As SqlException
          ' A SqlException is logged here and not rethrown, so the caller sees no error and Close
          ' still runs.
-         lstLog.Items.Add(exSql.Message.ToString)
+         lstLog.Items.Add(exSql.Message)
          txtErrorDetail.Text = sql
       End Try
 

@@ -58,7 +58,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Repost Cash Sales Completed, " & iCount & " Sales..." & Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Reposting Cash Sales. " & ex.Message.ToString)
+            lstLog.Items.Add("Error Reposting Cash Sales. " & ex.Message)
         Finally
             lblStatus.Text = "Idle"
         End Try

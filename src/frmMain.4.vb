@@ -124,7 +124,7 @@ Partial Public Class frmMain
                     End If
 
                 Catch exSql As SqlException
-                    Me.lstLog.Items.Add(exSql.Message.ToString())
+                    Me.lstLog.Items.Add(exSql.Message)
                     ' Shows the failing query so the SQL error can be traced. A failure here does
                     ' not stop the stock download.
                     Me.txtErrorDetail.Text = vSqlBadEditDate
@@ -450,7 +450,7 @@ Partial Public Class frmMain
                             "Barcode=AcStkAll.Barcode)")
 
         Catch exp As Exception
-            lstLog.Items.Add("Error Update Stock Item " & exp.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Item " & exp.Message)
             ' vCode holds the last item started in the insert loop. A failure in the later steps
             ' still logs that item.
             lstLog.Items.Add("Error Stock Item : " & vCode)

@@ -99,7 +99,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Any failure stops the remaining rows. There is no transaction, so rows already
             ' written stay.
-            lstLog.Items.Add("Error Update Category " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Category " & ex.Message)
         End Try
     End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update Stock Brand Completed..." & Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Stock Brand Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Brand Data " & ex.Message)
         End Try
     End Sub
 

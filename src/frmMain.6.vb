@@ -232,7 +232,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Any failure ends the whole run with a single log line. Cards already written stay,
             ' and later server deletions are skipped.
-            lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card File " & ex.Message)
         End Try
 
     End Sub

@@ -271,7 +271,7 @@ Partial Public Class frmMain
         Catch exp As Exception
             ' The error is only logged. Whatever was deleted or inserted before the failure stays
             ' in AcCard.
-            lstLog.Items.Add("Error Update Card File " & exp.Message.ToString)
+            lstLog.Items.Add("Error Update Card File " & exp.Message)
         End Try
 
     End Sub

@@ -437,7 +437,7 @@ Partial Public Class frmMain
 
             lstLog.Items.Add("Download Data Completed." & Now.ToLongTimeString)
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Misc Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Misc Data " & ex.Message)
         End Try
     End Sub
 

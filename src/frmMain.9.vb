@@ -72,7 +72,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Any failure ends the loop; rows already written stay, as no transaction wraps them.
             conn.Close()
-            lstLog.Items.Add("Error Update Card File " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Card File " & ex.Message)
         End Try
 
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             conn.Close()
-            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message)
         End Try
 
     End Sub
@@ -256,7 +256,7 @@ Partial Public Class frmMain
             End If
         Catch ex As Exception
             conn.Close()
-            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message)
         End Try
 
     End Sub
@@ -424,7 +424,7 @@ Partial Public Class frmMain
             lstLog.Items.Add("Update Fast Menu Completed..." + Now.ToLongTimeString)
         Catch ex As Exception
             conn.Close()
-            lstLog.Items.Add("Error Update Fast Menu Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Fast Menu Data " & ex.Message)
         End Try
 
     End Sub

@@ -99,7 +99,7 @@ Partial Public Class frmMain
                 Me.Refresh()
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Stock Item " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Item " & ex.Message)
             Throw
         Finally
             If InFile IsNot Nothing Then InFile.Dispose()
@@ -138,7 +138,7 @@ Partial Public Class frmMain
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
-            lstLog.Items.Add(ex.Message.ToString)
+            lstLog.Items.Add(ex.Message)
             MsgBox("Error During Import Data...", MsgBoxStyle.OkOnly, "Error Importing...")
         End Try
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class frmMain
                 lstLog.Items.Add("Update Stock Group Completed..." & Now.ToLongTimeString)
             End If
         Catch ex As Exception
-            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message.ToString)
+            lstLog.Items.Add("Error Update Stock Group Data " & ex.Message)
             Throw
         Finally
             If InFile IsNot Nothing Then InFile.Dispose()
