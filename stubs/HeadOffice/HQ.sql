@@ -98,7 +98,7 @@ CREATE TABLE AcCat (
 )
 GO
 
--- The code also reads seven fields the typed table lacks (frmMain.8.vb).
+-- The code also reads seven fields the typed table lacks (frmMain.MiscDownload.vb).
 -- Columns: typed AcDefacc.AcDefacc, then PointMethod, fGSTRate, GSTAccount, fNonGSTRate, NonGstAccount, DefaultDepartment, Cash.
 CREATE TABLE AcDefAcc (
     Card1 nvarchar(10),
@@ -286,7 +286,7 @@ CREATE TABLE AcTempStk (
 GO
 
 -- Columns: Code ... Notes as in the POSCustomer/TCPOSCustomer typed tables, the filter fields Type and PosUpdateDate,
--- then sIsGst, GstCode, Currency (read by frmMain.6.vb/7.vb). Filtered on Type, Active, IsMember, EditDate, PosUpdateDate, Code.
+-- then sIsGst, GstCode, Currency (read by frmMain.CustomerDownload.vb and frmMain.MemberDownload.vb). Filtered on Type, Active, IsMember, EditDate, PosUpdateDate, Code.
 CREATE TABLE POSCustomer (
     Code varchar(20),
     Name nvarchar(100),
@@ -349,7 +349,7 @@ CREATE TABLE POSGetServerDate (
 )
 GO
 
--- IsBaseUom and ArticleNo are read by frmMain.4.vb but are not in the typed table; PosUpdateDate is a filter field.
+-- IsBaseUom and ArticleNo are read by frmMain.StockDownload.vb but are not in the typed table; PosUpdateDate is a filter field.
 -- Columns: typed PosStockAll.PosStockAll, then IsBaseUom, ArticleNo, PosUpdateDate.
 CREATE TABLE POSStockAll (
     stockid nvarchar(20),
@@ -1201,7 +1201,7 @@ CREATE TABLE AcCSMPosUpload (
 )
 GO
 
--- Logical table PosCSMissingB (Repost Cash Sales, frmMain.30.vb): the cash sales uploaded to this server.
+-- Logical table PosCSMissingB (Repost Cash Sales, frmMain.RepostCashSales.vb): the cash sales uploaded to this server.
 CREATE VIEW PosCSMissingB AS SELECT DocumentNo, Counter, DocumentDate FROM AcCSMPosUpload
 GO
 
