@@ -34,7 +34,7 @@ Partial Public Class frmMain
             Dim tNow As Date = Date.Today
             Dim tQuery As String = ""
             Dim tTran As Integer = 0
-            Dim tExpression1, tWhere As WhereExpression
+            Dim tExpression1 As WhereExpression
             Dim dr As DataRow
 
             tExpression1 = New BinaryExpression(
@@ -66,16 +66,6 @@ Partial Public Class frmMain
                                    New FieldExpression("DateEnd"),
                                    New ConstantExpression(tNow, DataType.DateTime), BinaryOperator.GreaterOrEqual),
                                    BinaryOperator.And)
-
-            ' This filter holds only the counter and the STKPROMO document type.
-            tWhere = New BinaryExpression(
-                             New BinaryExpression(
-                               New FieldExpression("Counter"),
-                               New ConstantExpression(sDownCounter, DataType.String), BinaryOperator.Equal),
-                               New BinaryExpression(
-                               New FieldExpression("DocumentType"),
-                               New ConstantExpression("STKPROMO", DataType.String), BinaryOperator.Equal),
-                               BinaryOperator.And)
 
             ' Refresh repaints the form so the log line shows before the blocking server call.
             lstLog.Items.Add("Download Stock Promotion Record from Server..." + Now.ToLongTimeString)
