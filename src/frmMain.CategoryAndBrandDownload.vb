@@ -175,7 +175,6 @@ Partial Public Class frmMain
                         cmd.Transaction = tran
                         cmd.ExecuteNonQuery()
                         If tran IsNot Nothing Then tran.Commit()
-                        cmd.Connection.Close()
                         ' Reset because the statement is built by appending; without it, the next
                         ' row's command would hold two INSERTs.
                         strSQL1 = ""
