@@ -164,12 +164,12 @@ Partial Public Class frmMain
                         cmd.Parameters.Add(New SqlParameter("@CreateBy", SqlDbType.VarChar, 10))
                         cmd.Parameters("@CreateBy").Value = eachRow("CreateBy").ToString
                         cmd.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 4))
-                        cmd.Parameters("@CreateDate").Value = CDate(eachRow("CreateDate"))
+                        cmd.Parameters("@CreateDate").Value = If(IsDBNull(eachRow("CreateDate")), CObj(DBNull.Value), CDate(eachRow("CreateDate")))
 
                         cmd.Parameters.Add(New SqlParameter("@EditBy", SqlDbType.VarChar, 10))
                         cmd.Parameters("@EditBy").Value = eachRow("EditBy").ToString
                         cmd.Parameters.Add(New SqlParameter("@EditDate", SqlDbType.DateTime, 4))
-                        cmd.Parameters("@EditDate").Value = CDate(eachRow("EditDate"))
+                        cmd.Parameters("@EditDate").Value = If(IsDBNull(eachRow("EditDate")), CObj(DBNull.Value), CDate(eachRow("EditDate")))
                         Me.Refresh()
                         If tran Is Nothing Then cmd.Connection.Open()
                         cmd.Transaction = tran

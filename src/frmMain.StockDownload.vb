@@ -192,9 +192,9 @@ Partial Public Class frmMain
                     vSql = vSql + "@RangeDiscStaDate, @RangeDiscEndDate, @IsRangeDisc,@BaseUom,@Operator,@Conversion_Rate,@UomPrice,@sIsGstCom,@sIsGST,@AcGstTaxCodeSupply,@IsOpenNotes)"
 
 
-                    ' Each CDec, CDbl, CDate and CInt below throws if the server value is DBNull
-                    ' or not convertible. The outer catch then stops the whole loop and logs vCode
-                    ' as the failing item.
+                    ' A DBNull is passed on as a database null. CDec, CDbl, CDate, CInt and CChar
+                    ' still throw on a value they cannot convert; the outer catch then stops the
+                    ' whole loop and logs vCode as the failing item.
                     Dim sqlComm As New SqlCommand(vSql, conn)
                     sqlComm.Parameters.Add(New SqlParameter("@code", System.Data.SqlDbType.VarChar, 20))
                     sqlComm.Parameters("@code").Value = PosStockAll1_row("Stockid").ToString
@@ -206,25 +206,25 @@ Partial Public Class frmMain
                     sqlComm.Parameters.Add(New SqlParameter("@Description", System.Data.SqlDbType.NVarChar, 100))
                     sqlComm.Parameters("@Description").Value = PosStockAll1_row("Description").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@PosPrice", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@PosPrice").Value = CDec(PosStockAll1_row("PosPrice"))
+                    sqlComm.Parameters("@PosPrice").Value = If(IsDBNull(PosStockAll1_row("PosPrice")), CObj(DBNull.Value), CDec(PosStockAll1_row("PosPrice")))
                     sqlComm.Parameters.Add(New SqlParameter("@Description1", System.Data.SqlDbType.NVarChar, 100))
                     sqlComm.Parameters("@Description1").Value = PosStockAll1_row("Description1").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@Category", System.Data.SqlDbType.VarChar, 10))
                     sqlComm.Parameters("@Category").Value = PosStockAll1_row("Category").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@Cost", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Cost").Value = CDec(PosStockAll1_row("Cost"))
+                    sqlComm.Parameters("@Cost").Value = If(IsDBNull(PosStockAll1_row("Cost")), CObj(DBNull.Value), CDec(PosStockAll1_row("Cost")))
                     sqlComm.Parameters.Add(New SqlParameter("@Price1", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Price1").Value = CDec(PosStockAll1_row("Price1"))
+                    sqlComm.Parameters("@Price1").Value = If(IsDBNull(PosStockAll1_row("Price1")), CObj(DBNull.Value), CDec(PosStockAll1_row("Price1")))
                     sqlComm.Parameters.Add(New SqlParameter("@Price2", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Price2").Value = CDec(PosStockAll1_row("Price2"))
+                    sqlComm.Parameters("@Price2").Value = If(IsDBNull(PosStockAll1_row("Price2")), CObj(DBNull.Value), CDec(PosStockAll1_row("Price2")))
                     sqlComm.Parameters.Add(New SqlParameter("@Price3", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Price3").Value = CDec(PosStockAll1_row("Price3"))
+                    sqlComm.Parameters("@Price3").Value = If(IsDBNull(PosStockAll1_row("Price3")), CObj(DBNull.Value), CDec(PosStockAll1_row("Price3")))
                     sqlComm.Parameters.Add(New SqlParameter("@Price4", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Price4").Value = CDec(PosStockAll1_row("Price4"))
+                    sqlComm.Parameters("@Price4").Value = If(IsDBNull(PosStockAll1_row("Price4")), CObj(DBNull.Value), CDec(PosStockAll1_row("Price4")))
                     sqlComm.Parameters.Add(New SqlParameter("@Price5", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Price5").Value = CDec(PosStockAll1_row("Price5"))
+                    sqlComm.Parameters("@Price5").Value = If(IsDBNull(PosStockAll1_row("Price5")), CObj(DBNull.Value), CDec(PosStockAll1_row("Price5")))
                     sqlComm.Parameters.Add(New SqlParameter("@BalanceQty", System.Data.SqlDbType.Float, 6))
-                    sqlComm.Parameters("@BalanceQty").Value = CDbl(PosStockAll1_row("BalanceQty"))
+                    sqlComm.Parameters("@BalanceQty").Value = If(IsDBNull(PosStockAll1_row("BalanceQty")), CObj(DBNull.Value), CDbl(PosStockAll1_row("BalanceQty")))
                     sqlComm.Parameters.Add(New SqlParameter("@Notes", System.Data.SqlDbType.Text))
                     sqlComm.Parameters("@Notes").Value = PosStockAll1_row("Notes").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@Grp", System.Data.SqlDbType.VarChar, 10))
@@ -240,56 +240,56 @@ Partial Public Class frmMain
                     sqlComm.Parameters.Add(New SqlParameter("@Pwp", System.Data.SqlDbType.VarChar, 1))
                     sqlComm.Parameters("@Pwp").Value = PosStockAll1_row("Pwp").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@PwpDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@PwpDate").Value = CDate(PosStockAll1_row("PwpDate"))
+                    sqlComm.Parameters("@PwpDate").Value = If(IsDBNull(PosStockAll1_row("PwpDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("PwpDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@PwpEndDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@PwpEndDate").Value = CDate(PosStockAll1_row("PwpEndDate"))
+                    sqlComm.Parameters("@PwpEndDate").Value = If(IsDBNull(PosStockAll1_row("PwpEndDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("PwpEndDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@DiscQty", System.Data.SqlDbType.Float, 6))
-                    sqlComm.Parameters("@DiscQty").Value = CDbl(PosStockAll1_row("DiscQty"))
+                    sqlComm.Parameters("@DiscQty").Value = If(IsDBNull(PosStockAll1_row("DiscQty")), CObj(DBNull.Value), CDbl(PosStockAll1_row("DiscQty")))
                     sqlComm.Parameters.Add(New SqlParameter("@Discount", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Discount").Value = CDec(PosStockAll1_row("Discount"))
+                    sqlComm.Parameters("@Discount").Value = If(IsDBNull(PosStockAll1_row("Discount")), CObj(DBNull.Value), CDec(PosStockAll1_row("Discount")))
                     sqlComm.Parameters.Add(New SqlParameter("@chPriceExc", System.Data.SqlDbType.VarChar, 1))
                     sqlComm.Parameters("@chPriceExc").Value = PosStockAll1_row("chPriceExc").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@EditDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@EditDate").Value = CDate(PosStockAll1_row("EditDate"))
+                    sqlComm.Parameters("@EditDate").Value = If(IsDBNull(PosStockAll1_row("EditDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("EditDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@MinimumPrice", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@MinimumPrice").Value = CDec(PosStockAll1_row("MinimumPrice"))
+                    sqlComm.Parameters("@MinimumPrice").Value = If(IsDBNull(PosStockAll1_row("MinimumPrice")), CObj(DBNull.Value), CDec(PosStockAll1_row("MinimumPrice")))
                     sqlComm.Parameters.Add(New SqlParameter("@PosPoints", System.Data.SqlDbType.Float, 6))
-                    sqlComm.Parameters("@PosPoints").Value = CDbl(PosStockAll1_row("PosPoints"))
+                    sqlComm.Parameters("@PosPoints").Value = If(IsDBNull(PosStockAll1_row("PosPoints")), CObj(DBNull.Value), CDbl(PosStockAll1_row("PosPoints")))
                     sqlComm.Parameters.Add(New SqlParameter("@PosRedeemPoints", System.Data.SqlDbType.Float, 6))
-                    sqlComm.Parameters("@PosRedeemPoints").Value = CDbl(PosStockAll1_row("PosRedeemPoints"))
+                    sqlComm.Parameters("@PosRedeemPoints").Value = If(IsDBNull(PosStockAll1_row("PosRedeemPoints")), CObj(DBNull.Value), CDbl(PosStockAll1_row("PosRedeemPoints")))
                     sqlComm.Parameters.Add(New SqlParameter("@PosPwpAmount", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@PosPwpAmount").Value = CDec(PosStockAll1_row("PosPwpAmount"))
+                    sqlComm.Parameters("@PosPwpAmount").Value = If(IsDBNull(PosStockAll1_row("PosPwpAmount")), CObj(DBNull.Value), CDec(PosStockAll1_row("PosPwpAmount")))
                     sqlComm.Parameters.Add(New SqlParameter("@PosPwpPrice", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@PosPwpPrice").Value = CDec(PosStockAll1_row("PosPwpPrice"))
+                    sqlComm.Parameters("@PosPwpPrice").Value = If(IsDBNull(PosStockAll1_row("PosPwpPrice")), CObj(DBNull.Value), CDec(PosStockAll1_row("PosPwpPrice")))
                     sqlComm.Parameters.Add(New SqlParameter("@PosIsFreeOne", System.Data.SqlDbType.VarChar, 1))
                     sqlComm.Parameters("@PosIsFreeOne").Value = PosStockAll1_row("PosIsFreeOne").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@PromoPrice", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@PromoPrice").Value = CDec(PosStockAll1_row("PromoPrice"))
+                    sqlComm.Parameters("@PromoPrice").Value = If(IsDBNull(PosStockAll1_row("PromoPrice")), CObj(DBNull.Value), CDec(PosStockAll1_row("PromoPrice")))
                     sqlComm.Parameters.Add(New SqlParameter("@PromoStaTime", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@PromoStaTime").Value = CDate(PosStockAll1_row("PromoStaTime"))
+                    sqlComm.Parameters("@PromoStaTime").Value = If(IsDBNull(PosStockAll1_row("PromoStaTime")), CObj(DBNull.Value), CDate(PosStockAll1_row("PromoStaTime")))
                     sqlComm.Parameters.Add(New SqlParameter("@PromoEndTime", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@PromoEndTime").Value = CDate(PosStockAll1_row("PromoEndTime"))
+                    sqlComm.Parameters("@PromoEndTime").Value = If(IsDBNull(PosStockAll1_row("PromoEndTime")), CObj(DBNull.Value), CDate(PosStockAll1_row("PromoEndTime")))
                     sqlComm.Parameters.Add(New SqlParameter("@StkStaDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@StkStaDate").Value = CDate(PosStockAll1_row("StkStaDate"))
+                    sqlComm.Parameters("@StkStaDate").Value = If(IsDBNull(PosStockAll1_row("StkStaDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("StkStaDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@FreeStaDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@FreeStaDate").Value = CDate(PosStockAll1_row("FreeStaDate"))
+                    sqlComm.Parameters("@FreeStaDate").Value = If(IsDBNull(PosStockAll1_row("FreeStaDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("FreeStaDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@FreeEndDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@FreeEndDate").Value = CDate(PosStockAll1_row("FreeEndDate"))
+                    sqlComm.Parameters("@FreeEndDate").Value = If(IsDBNull(PosStockAll1_row("FreeEndDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("FreeEndDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@MixId", System.Data.SqlDbType.VarChar, 20))
                     sqlComm.Parameters("@MixId").Value = PosStockAll1_row("MixId").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@MixStaDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@MixStaDate").Value = CDate(PosStockAll1_row("MixStaDate"))
+                    sqlComm.Parameters("@MixStaDate").Value = If(IsDBNull(PosStockAll1_row("MixStaDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("MixStaDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@MixEndDate", System.Data.SqlDbType.DateTime, 4))
-                    sqlComm.Parameters("@MixEndDate").Value = CDate(PosStockAll1_row("MixEndDate"))
+                    sqlComm.Parameters("@MixEndDate").Value = If(IsDBNull(PosStockAll1_row("MixEndDate")), CObj(DBNull.Value), CDate(PosStockAll1_row("MixEndDate")))
                     sqlComm.Parameters.Add(New SqlParameter("@MixNoOfItem", System.Data.SqlDbType.Int, 8))
                     ' The server column is MixNoItem, not MixNoOfItem.
-                    sqlComm.Parameters("@MixNoOfItem").Value = CInt(PosStockAll1_row("MixNoItem"))
+                    sqlComm.Parameters("@MixNoOfItem").Value = If(IsDBNull(PosStockAll1_row("MixNoItem")), CObj(DBNull.Value), CInt(PosStockAll1_row("MixNoItem")))
                     sqlComm.Parameters.Add(New SqlParameter("@MixDiscount", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@MixDiscount").Value = CDec(PosStockAll1_row("MixDiscount"))
+                    sqlComm.Parameters("@MixDiscount").Value = If(IsDBNull(PosStockAll1_row("MixDiscount")), CObj(DBNull.Value), CDec(PosStockAll1_row("MixDiscount")))
                     sqlComm.Parameters.Add(New SqlParameter("@IsBaseUom", System.Data.SqlDbType.VarChar, 1))
                     sqlComm.Parameters("@IsBaseUom").Value = PosStockAll1_row("IsBaseUom").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@Tax", System.Data.SqlDbType.Decimal, 5))
-                    sqlComm.Parameters("@Tax").Value = CDec(PosStockAll1_row("Tax"))
+                    sqlComm.Parameters("@Tax").Value = If(IsDBNull(PosStockAll1_row("Tax")), CObj(DBNull.Value), CDec(PosStockAll1_row("Tax")))
                     sqlComm.Parameters.Add(New SqlParameter("@ArticleNo", System.Data.SqlDbType.VarChar, 20))
                     sqlComm.Parameters("@ArticleNo").Value = PosStockAll1_row("ArticleNo").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@DiscQtyIsvalue", System.Data.SqlDbType.VarChar, 1))
@@ -325,9 +325,9 @@ Partial Public Class frmMain
                     sqlComm.Parameters.Add(New SqlParameter("@Operator", System.Data.SqlDbType.VarChar, 1))
                     sqlComm.Parameters("@Operator").Value = PosStockAll1_row("Operator").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@Conversion_Rate", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@Conversion_Rate").Value = CDec(PosStockAll1_row("Conversion_Rate"))
+                    sqlComm.Parameters("@Conversion_Rate").Value = If(IsDBNull(PosStockAll1_row("Conversion_Rate")), CObj(DBNull.Value), CDec(PosStockAll1_row("Conversion_Rate")))
                     sqlComm.Parameters.Add(New SqlParameter("@UOMPrice", System.Data.SqlDbType.Money, 9))
-                    sqlComm.Parameters("@UOMPrice").Value = CDec(PosStockAll1_row("UOMPrice"))
+                    sqlComm.Parameters("@UOMPrice").Value = If(IsDBNull(PosStockAll1_row("UOMPrice")), CObj(DBNull.Value), CDec(PosStockAll1_row("UOMPrice")))
                     sqlComm.Parameters.Add(New SqlParameter("@sIsGSTCom", System.Data.SqlDbType.NChar, 1))
                     ' Unlike the other columns, this value is passed as it stands, without
                     ' ToString. A DBNull is sent as NULL.
@@ -335,7 +335,7 @@ Partial Public Class frmMain
                     sqlComm.Parameters.Add(New SqlParameter("@sIsGST", System.Data.SqlDbType.NChar, 1))
                     ' The server column sIsGSTItem feeds sIsGST. CChar keeps only the first
                     ' character.
-                    sqlComm.Parameters("@sIsGST").Value = CChar(PosStockAll1_row("sIsGSTItem"))
+                    sqlComm.Parameters("@sIsGST").Value = If(IsDBNull(PosStockAll1_row("sIsGSTItem")), CObj(DBNull.Value), CChar(PosStockAll1_row("sIsGSTItem")))
                     sqlComm.Parameters.Add(New SqlParameter("@AcGstTaxCodeSupply", System.Data.SqlDbType.VarChar, 10))
                     sqlComm.Parameters("@AcGstTaxCodeSupply").Value = PosStockAll1_row("AcGstTaxCodeSupply").ToString
                     sqlComm.Parameters.Add(New SqlParameter("@IsOpenNotes", System.Data.SqlDbType.VarChar, 1))

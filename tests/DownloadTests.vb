@@ -131,7 +131,9 @@ Public Class DownloadTests
             Dim before As New Date(2024, 1, 1)
             Put(s.Pos, "AcStkAll", "Code", "A100", "Uom", "PCS", "Description", "Old A")
             Put(s.Pos, "AcStkAll", "Code", "LOC1", "Uom", "PCS", "Description", "Local only")
-            Put(s.Hq, "POSStockAll", "stockid", "A100", "uom", "PCS", "Description", "HQ A", "Counter", "01", "sIsGstItem", "N", "EditDate", before, "PosUpdateDate", before)
+            ' A100 has no PWP date and no tax: Download All still takes it and every row after it.
+            Put(s.Hq, "POSStockAll", "stockid", "A100", "uom", "PCS", "Description", "HQ A", "Counter", "01", "sIsGstItem", "N", "EditDate", before, "PosUpdateDate", before, _
+                "PwpDate", DBNull.Value, "Tax", DBNull.Value)
             Put(s.Hq, "POSStockAll", "stockid", "B200", "uom", "PCS", "Description", "HQ B", "Counter", "01", "sIsGstItem", "N", "EditDate", Edited.AddDays(5))
             ' Each code table has its own cutoff: races were edited locally on the item date, areas long before.
             Put(s.Pos, "AcRace", "Code", "CH", "Description", "Old race")
@@ -139,7 +141,7 @@ Public Class DownloadTests
             Put(s.Hq, "AcRace", "Code", "CH", "Description", "HQ race", "EditDate", before)
             Put(s.Hq, "AcArea", "Code", "KL", "Description", "HQ area", "EditDate", New Date(2022, 6, 1))
             Put(s.Hq, "AcArea", "Code", "PJ", "Description", "Petaling")
-            ' A changed brand the counter cannot take (no create date) leaves the local one in place.
+            ' A changed brand with no create date comes down, in both modes.
             Put(s.Pos, "AcBrand", "Code", "NES", "Description", "Nestle")
             Put(s.Hq, "AcBrand", "Code", "NES", "Description", "Nestle SA", "CreateDate", DBNull.Value, "EditDate", Edited.AddDays(5))
 
@@ -149,7 +151,7 @@ Public Class DownloadTests
             Assert.Equal("Local only", Value(s.Pos, "Select Description From AcStkAll Where Code = 'LOC1'"))
             Assert.Equal("Old race", Value(s.Pos, "Select Description From AcRace Where Code = 'CH'"))
             Assert.Equal("HQ area", Value(s.Pos, "Select Description From AcArea Where Code = 'KL'"))
-            Assert.Equal("Nestle", Value(s.Pos, "Select Description From AcBrand Where Code = 'NES'"))
+            Assert.Equal("Nestle SA", Value(s.Pos, "Select Description From AcBrand Where Code = 'NES'"))
 
             ' Download All in the same session: the server's rows replace the local tables, and a
             ' code deleted on the server since the first run stays gone.
@@ -157,6 +159,7 @@ Public Class DownloadTests
             Download(form, True)
             Assert.Equal("HQ A", Value(s.Pos, "Select Description From AcStkAll Where Code = 'A100'"))
             Assert.Equal(2, Site.Query(s.Pos, "Select Code From AcStkAll").Rows.Count)
+            Assert.Equal("Nestle SA", Value(s.Pos, "Select Description From AcBrand Where Code = 'NES'"))
             Assert.Equal("HQ race", Value(s.Pos, "Select Description From AcRace Where Code = 'CH'"))
             Assert.Equal("KL", Value(s.Pos, "Select Code From AcArea"))
             Assert.Equal(1, Site.Query(s.Pos, "Select Code From AcArea").Rows.Count)
