@@ -92,6 +92,9 @@ Public Class ImportExportTests
             Site.Execute(s.Pos, "Insert Into AcStkAll(Code, Uom, BarCode, Description, PicturePath) Values ('S1', 'UNIT', 'B1', 'Old', @p0)", "/pic/b1.png")
             Site.Execute(s.Pos, "Insert Into AcCat(Code, Description, CreateBy) Values ('C1', 'Old', 'KEEP')")
             WriteTable(folder, "AcStkAll", StockColumns, StockRow("S1", "B1", "Pen", "2.5"), StockRow("S2", "B2", "Ink", "7"))
+            ' Items without promotion dates or tax: the export leaves those elements out.
+            Dim stockFile As String = At(folder, "AcStkAll.xml")
+            File.WriteAllText(stockFile, Text.RegularExpressions.Regex.Replace(File.ReadAllText(stockFile), "<(PromoStaTime|PromoEndTime|Tax)>[^<]*</\1>", ""))
             WriteTable(folder, "AcGroup", "Code|Description|CreateBy|CreateDate|EditBy|EditDate|Points|PointAmount", "G1|Stationery|ADM|2024-01-02|ADM|2024-01-03|1|10")
             WriteTable(folder, "AcCat", "Code|Description|CreateBy|CreateDate|EditBy|EditDate", "C1|Writing|ADM|2024-01-02|ADM|2024-01-03", "C2|Paper|ADM|2024-01-02|ADM|2024-01-03")
             Dim card As New List(Of String)
@@ -110,6 +113,7 @@ Public Class ImportExportTests
             Dim stock As DataTable = Site.Query(s.Pos, "Select Code, Description, POSPrice, PicturePath From AcStkAll Order By Code")
             Assert.Equal({"S1", "S2"}, stock.Rows.Cast(Of DataRow)().Select(Function(r) r("Code").ToString()))
             Assert.Equal({"Pen", "2.5", "/pic/b1.png"}, {stock.Rows(0)("Description").ToString(), CDec(stock.Rows(0)("POSPrice")).ToString("0.##"), stock.Rows(0)("PicturePath").ToString()})
+            Assert.Equal(0, Site.Query(s.Pos, "Select Code From AcStkAll Where PromoStaTime Is Not Null Or Tax Is Not Null").Rows.Count)
             Assert.Equal("Stationery", Site.Query(s.Pos, "Select Description From AcGroup Where Code = @p0", "G1").Rows(0)(0))
             Dim cats As DataTable = Site.Query(s.Pos, "Select Code, Description, CreateBy From AcCat Order By Code")
             Assert.Equal("C1 Writing KEEP|C2 Paper ADM", String.Join("|", cats.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray))))
