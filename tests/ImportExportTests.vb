@@ -157,7 +157,7 @@ Public Class ImportExportTests
     Public Sub ExportWritesUnsentTransactionsThatImportReadsBack()
         Using s As New Site()
             Dim folder As String = Path.Combine(s.Folder, "export")
-            Site.Execute(s.Pos, "Insert Into AcCSM(DocumentNo, DocumentDate, Status, IsSync, NetAmount) Values ('D1', @p0, 'C', 'N', 12.5)", New Date(2024, 3, 5, 9, 7, 0))
+            Site.Execute(s.Pos, "Insert Into AcCSM(DocumentNo, DocumentDate, UploadDate, Status, IsSync, NetAmount) Values ('D1', @p0, @p0, 'C', 'N', 12.5)", New Date(2024, 3, 5, 9, 7, 0))
             Site.Execute(s.Pos, "Insert Into AcCSM(DocumentNo, DocumentDate, Status, IsSync, NetAmount) Values ('D0', @p0, 'C', 'Y', 1)", New Date(2024, 3, 4))
             Site.Execute(s.Pos, "Insert Into AcCSD(DocumentNo, ItemNo, StockID, Qty, Price) Values ('D1', 1, 'S1', 2, 6.25)")
             Site.Execute(s.Pos, "Insert Into AcCSD(DocumentNo, ItemNo, StockID, Qty, Price) Values ('D0', 1, 'S1', 1, 1)")
@@ -177,6 +177,15 @@ Public Class ImportExportTests
             Assert.Equal("D1 S1 6.25", String.Join("|", ReadTable(folder, "AcCSD").Rows.Cast(Of DataRow)().Select(Function(r) r("DocumentNo").ToString() & " " & r("StockID").ToString() & " " & CDec(r("Price")).ToString("0.##"))))
             Assert.Equal("IO1", ReadTable(folder, "AcCshInOut").Rows.Cast(Of DataRow)().Single()("DocumentNo"))
             Assert.Equal("CC1", ReadTable(folder, "AcCshCnt").Rows.Cast(Of DataRow)().Single()("DocumentNo"))
+
+            ' ImportDataXml reads the exported sales from its fixed C:\SmartPOS files back into AcCSM.
+            For Each name As String In {"AcCSM.xml", "AcCSMCol.xml"}
+                File.Copy(At(folder, name), Path.Combine(s.Folder, "C:\SmartPOS\" & name))
+            Next
+            Site.Execute(s.Pos, "Delete From AcCSM")
+            Ui.Run(Sub() ZenroTro.StdFunc.ImportDataXml())
+            Dim sale As DataRow = Site.Query(s.Pos, "Select DocumentNo, DocumentDate, NetAmount, IsSync From AcCSM").Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("D1 2024-03-05 09:07 12.5 N", String.Join(" ", sale("DocumentNo"), CDate(sale("DocumentDate")).ToString("yyyy-MM-dd HH:mm"), CDec(sale("NetAmount")).ToString("0.##"), sale("IsSync")))
 
             Site.Execute(s.Pos, "Delete From AcSM")
             Ui.Run(Sub()
