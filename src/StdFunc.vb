@@ -94,10 +94,11 @@ Module StdFunc
       ' Each row read is added to AcCSM. A value is converted to the type of its AcCSM column, as
       ' the export wrote it as text, and an element missing from a row is stored as NULL.
       Dim tblAcCSM As DataTable = OpenSql("Select * From AcCSM Where 1 = 0")
+      Dim sInsert As String = "Insert Into AcCSM(" & String.Join(",", asField) & ") Values(@" & String.Join(",@", asField) & ")"
       Using conn As New SqlConnection(frmMain.sConnStr)
         conn.Open()
         For Each row As DataRow In tblData.Rows
-          Dim cmd As New SqlCommand("Insert Into AcCSM(" & String.Join(",", asField) & ") Values(@" & String.Join(",@", asField) & ")", conn)
+          Dim cmd As New SqlCommand(sInsert, conn)
           For i = 0 To asField.GetUpperBound(0)
             cmd.Parameters.AddWithValue("@" & asField(i), If(IsDBNull(row(i)), DBNull.Value, Convert.ChangeType(row(i), tblAcCSM.Columns(asField(i)).DataType, Globalization.CultureInfo.InvariantCulture)))
           Next i
